@@ -18,10 +18,10 @@ Public Class CustomSteps
     Private Sub CustomSteps_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         ' Set up things that are expected to exist
-        If System.IO.Directory.Exists("C:\Users\Public") Then
-            _AllUserDocuments = "C:\Users\Public\Documents"
-        ElseIf System.IO.Directory.Exists("C:\Documents And Settings\All Users\Documents") Then
-            _AllUserDocuments = "C:\Documents And Settings\All Users\Documents"
+        If System.IO.Directory.Exists("C:/Users/Public") Then
+            _AllUserDocuments = "C:/Users/Public/Documents"
+        ElseIf System.IO.Directory.Exists("C:/Documents And Settings/All Users/Documents") Then
+            _AllUserDocuments = "C:/Documents And Settings/All Users/Documents"
         Else
             _AllUserDocuments = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
         End If
@@ -86,13 +86,13 @@ Public Class CustomSteps
             ' Create the required folders.
             phase &= "Creating folders...."
             Dim AppDataPath As String
-            Dim XMLFolderPath As String = txtTarget.Text & "\CriminalComplaint"
+            Dim XMLFolderPath As String = txtTarget.Text & "/CriminalComplaint"
 
             If (Not Directory.Exists(XMLFolderPath)) Then Directory.CreateDirectory(XMLFolderPath)
-            If (Not Directory.Exists(XMLFolderPath & "\ReportPDF")) Then Directory.CreateDirectory(XMLFolderPath & "\ReportPDF")
-            If (Not Directory.Exists(XMLFolderPath & "\ReportXML")) Then Directory.CreateDirectory(XMLFolderPath & "\ReportXML")
+            If (Not Directory.Exists(XMLFolderPath & "/ReportPDF")) Then Directory.CreateDirectory(XMLFolderPath & "/ReportPDF")
+            If (Not Directory.Exists(XMLFolderPath & "/ReportXML")) Then Directory.CreateDirectory(XMLFolderPath & "/ReportXML")
 
-            AppDataPath = XMLFolderPath & "\AppData\"
+            AppDataPath = XMLFolderPath & "/AppData/"
 
             If (Not Directory.Exists(AppDataPath)) Then Directory.CreateDirectory(AppDataPath)
 
@@ -100,36 +100,36 @@ Public Class CustomSteps
             Dim InstallDataSrcDir As String = ""
             Dim inDataFiles() As String
 
-            If Directory.Exists("C:\Program Files\PelteViaCountyCircuitClerk\CriminalComplaint\") Then
-                InstallDataSrcDir = "C:\Program Files\PelteViaCountyCircuitClerk\CriminalComplaint\"
-            ElseIf Directory.Exists("C:\Program Files (x86)\PelteViaCountyCircuitClerk\CriminalComplaint\") Then
-                InstallDataSrcDir = "C:\Program Files (x86)\PelteViaCountyCircuitClerk\CriminalComplaint\"
+            If Directory.Exists("C:/Program Files/PelteViaCountyCircuitClerk/CriminalComplaint/") Then
+                InstallDataSrcDir = "C:/Program Files/PelteViaCountyCircuitClerk/CriminalComplaint/"
+            ElseIf Directory.Exists("C:/Program Files (x86)/PelteViaCountyCircuitClerk/CriminalComplaint/") Then
+                InstallDataSrcDir = "C:/Program Files (x86)/PelteViaCountyCircuitClerk/CriminalComplaint/"
             End If
 
             If InstallDataSrcDir.Length > 0 Then
                 ' This replaces phase rather than appending, so a failure during copying reports
                 ' only this step.
-                phase = "Copying application data files from " & InstallDataSrcDir & "ApplicationData\" & " to " & AppDataPath
+                phase = "Copying application data files from " & InstallDataSrcDir & "ApplicationData/" & " to " & AppDataPath
 
                 If (Not Directory.Exists(AppDataPath)) Then Directory.CreateDirectory(AppDataPath)
 
-                inDataFiles = Directory.GetFiles(InstallDataSrcDir & "ApplicationData\")
+                inDataFiles = Directory.GetFiles(InstallDataSrcDir & "ApplicationData/")
 
                 For Each theFile As String In inDataFiles
-                    ' This keeps the text after the last backslash. For example, "C:\A\x.xml" has
-                    ' its last "\" at index 4, so Substring(5, 5) gives "x.xml".
-                    Dim tFile As String = theFile.Substring((theFile.LastIndexOf("\") + 1), (theFile.Length - (theFile.LastIndexOf("\") + 1)))
+                    ' This keeps the file name after the last separator. For example, "C:/A/x.xml"
+                    ' gives "x.xml".
+                    Dim tFile As String = IO.Path.GetFileName(theFile)
 
                     ' Overwrite is on, so running setup again replaces the copied data files.
-                    File.Copy(InstallDataSrcDir & "ApplicationData\" & tFile, AppDataPath & tFile, True)
+                    File.Copy(InstallDataSrcDir & "ApplicationData/" & tFile, AppDataPath & tFile, True)
                 Next
 
                 ' Settings are assigned only after every file copies. Both list and statutes paths
                 ' end in a backslash, but the output paths do not.
                 My.Settings.Agency = cboMunip.SelectedItem.ToString
                 My.Settings.XMLListPath = AppDataPath
-                My.Settings.XMLOutputPath = XMLFolderPath & "\ReportXML"
-                My.Settings.PDFOutputPath = XMLFolderPath & "\ReportPDF"
+                My.Settings.XMLOutputPath = XMLFolderPath & "/ReportXML"
+                My.Settings.PDFOutputPath = XMLFolderPath & "/ReportPDF"
                 My.Settings.StatutesPath = AppDataPath
 
                 ' Setting DialogResult closes the modal form.

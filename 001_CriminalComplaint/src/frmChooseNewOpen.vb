@@ -99,9 +99,9 @@ Public Class frmChooseNewOpen
 
             For Each File As String In Files
                 If IO.File.Exists(File) = True Then
-                    ' This keeps the leading backslash, which the Replace calls strip. For
+                    ' The file name gets a leading backslash, which the Replace calls strip. For
                     ' "...\<date>_A_B_C.xml" the parts are "\<date>", "A", "B", "C.xml".
-                    Dim FileNameOnly As String = File.Substring(File.LastIndexOf("\"), File.Length - File.LastIndexOf("\"))
+                    Dim FileNameOnly As String = "\" & IO.Path.GetFileName(File)
                     Dim Parts() As String = FileNameOnly.Split(New Char() {CChar("_")})
                     Dim NewComplaint As ExistingComplaint
                     ' With three parts the last one loses ".xml" and the fourth value is empty.

@@ -89,7 +89,7 @@ Partial Public Class frmComplaint
     Private Sub btnOpenExisting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenExisting.Click
         Me.Hide()
         Dim DiagResult As DialogResult
-        Dim OpenExistingComplaintDialog As New frmChooseNewOpen(ShowOptionsOnly:=False, AllowCancel:=False)
+        Dim OpenExistingComplaintDialog As New frmChooseNewOpen(DefaultToCreateNew:=False, IsOpeningApp:=False)
         DiagResult = OpenExistingComplaintDialog.ShowDialog()
         If DiagResult = Windows.Forms.DialogResult.OK Then
             If OpenExistingComplaintDialog.CREATE_NEW_COMPLAINT Then
@@ -227,7 +227,7 @@ Partial Public Class frmComplaint
             Case Windows.Forms.DialogResult.No
                 'Go to an existing complaint
                 Me.Hide()
-                OpenExistingComplaintDialog = New frmChooseNewOpen(ShowOptionsOnly:=False, AllowCancel:=True)
+                OpenExistingComplaintDialog = New frmChooseNewOpen(DefaultToCreateNew:=False, IsOpeningApp:=True)
                 OpenExistingComplaintDialog.ShowDialog()
                 'We probably don't want to check anything here, the Open Complaint Screen
                 'should take care of displaying the existing complaint and what not.
@@ -704,7 +704,7 @@ Partial Public Class frmComplaint
         'No need for RTF source or default text -- the narrative screen will
         'automatically pull the RTF based on the charge ID and will
         'automatically substitute case info fields.
-        Dim NarrativeScreen As New frmSetNarrative(TheCharge:=_SelectedStatute, ExistingRTF:=Me.txtOffenseDesc.Rtf)
+        Dim NarrativeScreen As New frmSetNarrative(ActiveStatute:=_SelectedStatute, OriginalNarrative:=Me.txtOffenseDesc.Rtf)
 
         'Determine the results of the dialog box
         'Yes:  Chief clerk has done his/her thing, and the RTF code has been saved.
@@ -1016,7 +1016,7 @@ Partial Public Class frmComplaint
 
         'Show Options to Open Existing Complaint OR Create New Complaint on initial loading.
         Dim DiagResult As DialogResult
-        Dim OpenExistingComplaintDialog As New frmChooseNewOpen(ShowOptionsOnly:=True, AllowCancel:=True)
+        Dim OpenExistingComplaintDialog As New frmChooseNewOpen(DefaultToCreateNew:=True, IsOpeningApp:=True)
         DiagResult = OpenExistingComplaintDialog.ShowDialog
         ' Any result other than OK sets gUserWantsToExit and closes this form.
         If DiagResult = Windows.Forms.DialogResult.OK Then

@@ -264,22 +264,22 @@ Public Module mdlMain
             ' defendant and charge date without a report number map to the same names, and the
             ' later XML replaces the earlier.
             If reportData.ReportNumber IsNot Nothing AndAlso reportData.ReportNumber.Trim.Length > 0 Then
-                reportXMLFileName &= "\" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
+                reportXMLFileName &= "/" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
                     reportData.DefLastName.Trim + "_" + reportData.DefFirstName.Trim + "_" + reportData.ReportNumber + ".xml"
-                reportPDFFileName &= "\" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
+                reportPDFFileName &= "/" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
                     reportData.DefLastName.Trim + "_" + reportData.DefFirstName.Trim + "_" + reportData.ReportNumber + ".pdf"
-                extraReportPDFFileName &= "\" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
+                extraReportPDFFileName &= "/" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
                     reportData.DefLastName.Trim + "_" + reportData.DefFirstName.Trim + "_" + reportData.ReportNumber + "-ArrestWarrant.pdf"
-                noticeOfArrestPDF &= "\" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
+                noticeOfArrestPDF &= "/" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
                     reportData.DefLastName.Trim + "_" + reportData.DefFirstName.Trim + "_" + reportData.ReportNumber + "-NoticeOfArrestWithoutWarrant.pdf"
             Else
-                reportXMLFileName &= "\" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
+                reportXMLFileName &= "/" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
                     reportData.DefLastName.Trim + "_" + reportData.DefFirstName.Trim + ".xml"
-                reportPDFFileName &= "\" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
+                reportPDFFileName &= "/" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
                     reportData.DefLastName.Trim + "_" + reportData.DefFirstName.Trim + ".pdf"
-                extraReportPDFFileName &= "\" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
+                extraReportPDFFileName &= "/" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
                     reportData.DefLastName.Trim + "_" + reportData.DefFirstName.Trim + "-ArrestWarrant.pdf"
-                noticeOfArrestPDF &= "\" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
+                noticeOfArrestPDF &= "/" + String.Format("{0:yyyy-MM-dd}", (reportData.ChargeDate)) + "_" +
                     reportData.DefLastName.Trim + "_" + reportData.DefFirstName.Trim + "-NoticeOfArrestWithoutWarrant.pdf"
             End If
 
@@ -464,7 +464,7 @@ Public Module mdlMain
 
                 If ExportMethod = OutputOption.PDF Then
                     ' PDF opens the exported file in the default viewer through the shell.
-                    System.Diagnostics.Process.Start(ExtraReportPDFFileName)
+                    StartShell(New ProcessStartInfo(ExtraReportPDFFileName))
                 ElseIf ExportMethod = OutputOption.Print OrElse ExportMethod = OutputOption.PrintAndPDF Then
                     Dim info As New System.Diagnostics.ProcessStartInfo()
                     info.UseShellExecute = True
@@ -473,7 +473,7 @@ Public Module mdlMain
                     info.FileName = ExtraReportPDFFileName
 
                     Dim p As System.Diagnostics.Process = Nothing
-                    p = System.Diagnostics.Process.Start(info)
+                    p = StartShell(info)
 
                     If ExportMethod = OutputOption.Print Then
                         ' With Print alone no PDF is left behind. The 3-second wait gives the
@@ -505,7 +505,7 @@ Public Module mdlMain
         repDoc.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, PDFFileName)
 
         If ExportMethod = OutputOption.PDF Then
-            System.Diagnostics.Process.Start(PDFFileName)
+            StartShell(New ProcessStartInfo(PDFFileName))
         ElseIf ExportMethod = OutputOption.Print OrElse ExportMethod = OutputOption.PrintAndPDF Then
             Dim info As New System.Diagnostics.ProcessStartInfo()
             info.UseShellExecute = True
@@ -514,7 +514,7 @@ Public Module mdlMain
             info.FileName = PDFFileName
 
             Dim p As System.Diagnostics.Process = Nothing
-            p = System.Diagnostics.Process.Start(info)
+            p = StartShell(info)
 
             If ExportMethod = OutputOption.Print Then
                 ' With Print alone the file is removed after the 3-second wait that lets the shell
@@ -525,6 +525,17 @@ Public Module mdlMain
             End If
         End If
     End Sub
+
+    ''' <summary>
+    ''' Opens or prints a file through the desktop. Mono on Unix does not hand a document to the
+    ''' desktop's handler itself, so there the file goes to xdg-open by name.
+    ''' </summary>
+    Private Function StartShell(ByVal info As ProcessStartInfo) As Process
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            info = New ProcessStartInfo("xdg-open", """" & info.FileName & """")
+        End If
+        Return System.Diagnostics.Process.Start(info)
+    End Function
 
     ''' <summary>
     ''' Writes one CriminalComplaint element with a child element per public property of reportData.
@@ -610,12 +621,12 @@ Public Module mdlMain
         Dim writer As StreamWriter
         Dim errorText As String = "Runtime terminating: " & args.IsTerminating & vbCrLf & vbCrLf & "HandleUnhandledException caught : " & e.Message
 
-        If Directory.Exists("C:\Users\Public\Documents") Then
-            writer = New StreamWriter("C:\Users\Public\Documents\CriminalComplaintError.txt")
-        ElseIf Directory.Exists("C:\Documents And Settings\All Users\Documents") Then
-            writer = New StreamWriter("C:\Documents And Settings\All Users\Documents\CriminalComplaintError.txt")
+        If Directory.Exists("C:/Users/Public/Documents") Then
+            writer = New StreamWriter("C:/Users/Public/Documents/CriminalComplaintError.txt")
+        ElseIf Directory.Exists("C:/Documents And Settings/All Users/Documents") Then
+            writer = New StreamWriter("C:/Documents And Settings/All Users/Documents/CriminalComplaintError.txt")
         Else
-            writer = New StreamWriter(Environment.SpecialFolder.Personal.ToString() + "\CriminalComplaintError.txt")
+            writer = New StreamWriter(Environment.SpecialFolder.Personal.ToString() + "/CriminalComplaintError.txt")
         End If
 
         writer.Write(errorText)

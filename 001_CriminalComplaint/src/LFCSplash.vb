@@ -1,0 +1,7 @@
+''' <summary>
+''' Loading form shown while frmComplaint starts; frmComplaint.UpdateText writes each step into
+''' LoadStatus.
+''' </summary>
+Public Class LFCSplash
+
+End Class
