@@ -81,7 +81,7 @@ Public Class LongFormComplaintLibraryTests
     Private Sub StartServer(ByVal served As Byte())
         _served = served
         _listener = New HttpListener
-        _listener.Prefixes.Add("http://127.0.0.1:8765/")
+        _listener.Prefixes.Add("http://127.0.0.1:8766/")
         _listener.Start()
         Dim t As New Thread(AddressOf Serve)
         t.IsBackground = True
