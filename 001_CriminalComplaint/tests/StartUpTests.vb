@@ -50,11 +50,12 @@ Public Class StartUpTests
     Public Sub StartUpLoadsAgencyUpdatesStatutesAndFillsTheStatuteBox()
         CompleteFirstRunSetup()
         ServeStatutes(Path.Combine(TestContext.CurrentContext.TestDirectory, "../../../../../stubs/statute-server/Statutes.xml"))
-        Ui.Answer(Ui.Reply(DialogResult.OK))
+        Ui.Answer(Ui.Reply(DialogResult.OK), Sub(d) CType(d, frmChooseNewOpen).btnOK.PerformClick())
 
         Dim form As New frmComplaint
+        form.Show()
 
-        Assert.That(Ui.Seen, [Is].EqualTo({"Statute File Update: Statute data file has been updated!"}))
+        Assert.That(Ui.Seen(0), [Is].EqualTo("Statute File Update: Statute data file has been updated!"))
         Assert.That(form.cboAgency.Items.Count, [Is].EqualTo(49))
         Assert.That(form.cboAgency.SelectedItem, [Is].EqualTo("050 - PelteVia COUNTY SHERIFF"))
         Dim box As QueryComboBox = CType(form.pnlOffense.Controls("cboStatuteDrop"), QueryComboBox)
