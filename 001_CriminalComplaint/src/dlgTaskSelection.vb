@@ -26,6 +26,8 @@ Public Class dlgTaskSelection
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        ' Closing this dialog first ends its own message loop, so that the exit also ends the main one.
+        Me.Close()
         Application.Exit()
     End Sub
 End Class
