@@ -51,6 +51,7 @@ Public Class frmChargeReview
 
         If _SelectedChargeIndex >= 0 Then
             ' The index must be below the charge count, or this throws.
+            dgCharges.ClearSelection()
             dgCharges.Rows(_SelectedChargeIndex).Selected = True
         End If
 

@@ -15,6 +15,8 @@ Public Class frmChooseNewOpen
 
         ' Add any initialization after the InitializeComponent() call.
         IS_OPENING_APP = IsOpeningApp
+        ' Cancel asks before it closes (btnCancel_Click), so the button must not close the form itself.
+        btnCancel.DialogResult = Windows.Forms.DialogResult.None
 
         ' Checking this runs rdoOpenExisting_CheckedChanged, so the list is filled here and again
         ' in Load. PopulateExisting clears it first, so nothing is duplicated.

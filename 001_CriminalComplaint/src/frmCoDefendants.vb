@@ -30,9 +30,9 @@ Public Class frmCoDefendants
             MessageBox.Show("You have not entered any Co-Defendant information.  Please enter information and try again, or click cancel to return to previous screen." & vbTab, "No Info Entered", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         Else
-            ' Splitting on CR alone leaves an LF at the start of each later line, and Trim removes
-            ' it. "A" CR LF "B" CR LF gives "A", "B" and a final empty entry.
-            ArrLines = txtCoDefendants.Text.Split(New Char() {CChar(vbCr)})
+            ' Lines end in CR LF, or in LF alone under Mono. "A" CR LF "B" CR LF gives "A", "B" and
+            ' a final empty entry.
+            ArrLines = txtCoDefendants.Text.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
         End If
         If ArrLines.Length = 0 Then
             MessageBox.Show("You have not entered any Co-Defendant information.  Please enter information and try again, or click cancel to return to previous screen." & vbTab, "No Info Entered", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

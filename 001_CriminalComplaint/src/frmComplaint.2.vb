@@ -174,7 +174,7 @@ Partial Public Class frmComplaint
                             If m IsNot Nothing AndAlso m.Length > 0 Then
                                 If _CoDefendantList Is Nothing Then _CoDefendantList = New List(Of String)
                                 For Each strD As String In m
-                                    _CoDefendantList.Add(strD)
+                                    _CoDefendantList.Add(strD.Trim)
                                 Next
                             End If
                         End If

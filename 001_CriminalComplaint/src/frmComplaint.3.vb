@@ -712,9 +712,11 @@ Partial Public Class frmComplaint
 
         If NarrativeScreen.ShowDialog = Windows.Forms.DialogResult.Yes Then
 
-            ' Setting Rtf raises TextChanged, which enables Add Charge if a statute is selected
-            ' and the charge date is inside the one-year window.
+            ' Setting Rtf raises TextChanged on Windows but not under Mono, so the handler is run
+            ' here too. It enables Add Charge if a statute is selected and the charge date is
+            ' inside the one-year window.
             txtOffenseDesc.Rtf = NarrativeScreen.SavedNarrative
+            txtOffenseDesc_TextChanged(txtOffenseDesc, EventArgs.Empty)
 
             'See if there is already a charge with this number
             'and update it accordingly.
@@ -750,6 +752,7 @@ Partial Public Class frmComplaint
             'User wishes to edit a charge.
             'Open the Charge Review screen for complaint and pass it the charges list
             'and the selected charge
+            gSortChargesBySeverity = False
             Dim ChargeReview As New frmChargeReview(gCitationData.ChargeList, e.RowIndex)
 
             'When done, resort, repopulate, and erase (or not) chief clerk views.

@@ -626,7 +626,7 @@ Public Module mdlMain
         ElseIf Directory.Exists("C:/Documents And Settings/All Users/Documents") Then
             writer = New StreamWriter("C:/Documents And Settings/All Users/Documents/CriminalComplaintError.txt")
         Else
-            writer = New StreamWriter(Environment.SpecialFolder.Personal.ToString() + "/CriminalComplaintError.txt")
+            writer = New StreamWriter(Environment.GetFolderPath(Environment.SpecialFolder.Personal) + "/CriminalComplaintError.txt")
         End If
 
         writer.Write(errorText)

@@ -526,13 +526,14 @@ Public Class ChargeFields : Implements IComparable
             ' returns "".
             Dim sSection As String = ""
             If (_StatuteId IsNot Nothing) AndAlso (_StatuteId.Length > 0) AndAlso (_StatuteId.Contains("-")) Then
-                ' The section is whatever follows the Act plus one separator character. For
-                ' "720-5/12-3" the Act is "5" at index 4, so the count is 10 - (4 + 1) - 1 = 4,
+                ' The section is whatever follows the Act plus one separator character. The Act is
+                ' looked for from the first hyphen on, so digits of the chapter are not taken for it.
+                ' For "720-5/12-3" the Act is "5" at index 4, so the count is 10 - (4 + 1) - 1 = 4,
                 ' and Right gives "12-3".
                 If _StatuteId.Contains(StatuteAct) Then
-                    Dim nSectionCharCount As Integer = _StatuteId.Length - _StatuteId.IndexOf(StatuteAct)
+                    Dim nSectionCharCount As Integer = _StatuteId.Length - (_StatuteId.IndexOf(StatuteAct, _StatuteId.IndexOf("-")) + StatuteAct.Length) - 1
                     If nSectionCharCount > 0 Then
-                        sSection = Right(_StatuteId, _StatuteId.Length - (_StatuteId.IndexOf(StatuteAct) + StatuteAct.Length) - 1)
+                        sSection = Right(_StatuteId, nSectionCharCount)
                     End If
                 End If
                 Return sSection
