@@ -1,5 +1,3 @@
-Imports System.Net
-Imports System.Threading
 Imports LongFormComplaintLibrary
 
 ''' <summary>
@@ -8,11 +6,10 @@ Imports LongFormComplaintLibrary
 ''' </summary>
 <TestFixture>
 Public Class LongFormComplaintLibraryTests
+    Inherits ProgramTestBase
 
     Private ReadOnly AppDataPath As String = Path.Combine(TestContext.CurrentContext.TestDirectory, "ApplicationData") & "/"
     Private _tempPath As String
-    Private _listener As HttpListener
-    Private _served As Byte()
 
     <SetUp>
     Public Sub SetUp()
@@ -23,7 +20,6 @@ Public Class LongFormComplaintLibraryTests
 
     <TearDown>
     Public Sub TearDown()
-        StopServer()
         Directory.Delete(_tempPath, True)
     End Sub
 
@@ -58,9 +54,10 @@ Public Class LongFormComplaintLibraryTests
     <Test>
     Public Sub NewerServerFileIsFoundAndDownloaded()
         Dim shipped As String = File.ReadAllText(_tempPath & "Statutes.xml")
-        StartServer(System.Text.Encoding.UTF8.GetBytes(shipped.Replace("</Statutes>",
+        File.WriteAllText(_tempPath & "Newer.xml", shipped.Replace("</Statutes>",
             "<Statute><StatuteID>720-5/21-1(a)(1)</StatuteID><Description>CRIMINAL DAMAGE TO PROPERTY</Description>" &
-            "<ChargeClass>A</ChargeClass><CaseType>CM</CaseType></Statute></Statutes>")))
+            "<ChargeClass>A</ChargeClass><CaseType>CM</CaseType></Statute></Statutes>"))
+        ServeStatutes(_tempPath & "Newer.xml")
 
         Assert.That(LongFormComplaintLibrary.DownloadStatuteFile.CheckForNewStatuteFile(_tempPath), [Is].EqualTo("True"))
         Assert.That(LongFormComplaintLibrary.DownloadStatuteFile.DownloadStatuteFile(_tempPath), [Is].EqualTo("Statute data file has been updated!"))
@@ -70,41 +67,11 @@ Public Class LongFormComplaintLibraryTests
 
     <Test>
     Public Sub FailedDownloadReportsErrorAndKeepsTheFile()
-        StartServer(New Byte() {})
-        StopServer()
+        ' No server is listening on the update address.
         Dim before As String = File.ReadAllText(_tempPath & "Statutes.xml")
 
         Assert.That(LongFormComplaintLibrary.DownloadStatuteFile.DownloadStatuteFile(_tempPath), Does.Contain("Error"))
         Assert.That(File.ReadAllText(_tempPath & "Statutes.xml"), [Is].EqualTo(before))
-    End Sub
-
-    Private Sub StartServer(ByVal served As Byte())
-        _served = served
-        _listener = New HttpListener
-        _listener.Prefixes.Add("http://127.0.0.1:8766/")
-        _listener.Start()
-        Dim t As New Thread(AddressOf Serve)
-        t.IsBackground = True
-        t.Start()
-    End Sub
-
-    Private Sub Serve()
-        Try
-            Do
-                Dim context As HttpListenerContext = _listener.GetContext()
-                context.Response.OutputStream.Write(_served, 0, _served.Length)
-                context.Response.Close()
-            Loop
-        Catch ex As Exception
-            ' The listener was stopped.
-        End Try
-    End Sub
-
-    Private Sub StopServer()
-        If _listener IsNot Nothing Then
-            _listener.Close()
-            _listener = Nothing
-        End If
     End Sub
 
 End Class

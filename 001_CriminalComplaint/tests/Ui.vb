@@ -127,7 +127,7 @@ Public MustInherit Class ProgramTestBase
         End Try
     End Sub
 
-    Private Sub StopServer()
+    Protected Sub StopServer()
         If _listener IsNot Nothing Then _listener.Close()
         _listener = Nothing
     End Sub
