@@ -16,35 +16,6 @@ Public Class OutputTests
     Private Shared ReadOnly Stay As Action(Of Form) = Sub(d) CType(d, dlgTaskSelection).btnStay.PerformClick()
     Private ReadOnly BaseName As String = Today.ToString("yyyy-MM-dd") & "_Doe_John_ABCD-24-000123"
 
-    Private WithEvents _watchdog As Windows.Forms.Timer
-    Private _deadline As Date
-
-    <SetUp>
-    Public Sub PutViewerStandInOnPathAndStartWatchdog()
-        Dim bin As String = Path.GetFullPath(Path.Combine(TestContext.CurrentContext.TestDirectory, "../../../../../stubs/bin"))
-        Dim searchPath As String = Environment.GetEnvironmentVariable("PATH")
-        If Not searchPath.StartsWith(bin & ":") Then Environment.SetEnvironmentVariable("PATH", bin & ":" & searchPath)
-        _deadline = Date.Now.AddSeconds(60)
-        _watchdog = New Windows.Forms.Timer With {.Interval = 500}
-        _watchdog.Start()
-    End Sub
-
-    <TearDown>
-    Public Sub StopWatchdog()
-        _watchdog.Dispose()
-    End Sub
-
-    ''' <summary>
-    ''' When a broken job opens a dialog no step expects, closes every modal form after the deadline,
-    ''' so that the test fails instead of waiting for ever.
-    ''' </summary>
-    Private Sub Watchdog_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _watchdog.Tick
-        If Date.Now < _deadline Then Return
-        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-            f.DialogResult = DialogResult.Cancel
-        Next
-    End Sub
-
     ''' <summary>The main form with a defendant, complainant, report number and the given charges.</summary>
     Private Function StartComplaint(ParamArray statuteIds As String()) As frmComplaint
         Dim form As frmComplaint = StartMainForm()

@@ -51,9 +51,9 @@ Friend Class Ui
 End Class
 
 ''' <summary>
-''' A run folder laid out as the start script does, with the settings the first-run setup leaves and
-''' a statute update server on the tests' StatuteUpdateUrl, so that the program's forms start as
-''' they do for a user.
+''' A run folder laid out as the start script does, with stubs/bin first on PATH, the settings the
+''' first-run setup leaves and a statute update server on the tests' StatuteUpdateUrl, so that the
+''' program's forms start as they do for a user.
 ''' </summary>
 Public MustInherit Class ProgramTestBase
     Protected Shared ReadOnly ShippedData As String = Path.Combine(TestContext.CurrentContext.TestDirectory, "ApplicationData")
@@ -62,6 +62,8 @@ Public MustInherit Class ProgramTestBase
     Private _listener As HttpListener
     Private _served As Byte()
     Private _oldDirectory As String
+    Private WithEvents _watchdog As System.Windows.Forms.Timer
+    Private _deadline As Date
 
     <SetUp>
     Public Sub LayOutRunFolder()
@@ -77,6 +79,12 @@ Public MustInherit Class ProgramTestBase
         Next
         Environment.CurrentDirectory = RunFolder
         Environment.SetEnvironmentVariable("CC_OPENED", Path.Combine(RunFolder, "opened"))
+        Dim bin As String = Path.GetFullPath(Path.Combine(TestContext.CurrentContext.TestDirectory, "../../../../../stubs/bin"))
+        Dim searchPath As String = Environment.GetEnvironmentVariable("PATH")
+        If Not searchPath.StartsWith(bin & ":") Then Environment.SetEnvironmentVariable("PATH", bin & ":" & searchPath)
+        _deadline = Date.Now.AddSeconds(60)
+        _watchdog = New System.Windows.Forms.Timer With {.Interval = 500}
+        _watchdog.Start()
         For Each name In {"Agency", "XMLListPath", "XMLOutputPath", "PDFOutputPath", "StatutesPath"}
             Global.CriminalComplaint.My.MySettings.Default(name) = ""
         Next
@@ -84,6 +92,7 @@ Public MustInherit Class ProgramTestBase
 
     <TearDown>
     Public Sub CloseEverything()
+        _watchdog.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
@@ -94,6 +103,17 @@ Public MustInherit Class ProgramTestBase
         Catch ex As IOException
         End Try
         Ui.AssertAllAnswered()
+    End Sub
+
+    ''' <summary>
+    ''' When a broken job opens a dialog no step expects, closes every modal form after the deadline,
+    ''' so that the test fails instead of waiting for ever.
+    ''' </summary>
+    Private Sub Watchdog_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _watchdog.Tick
+        If Date.Now < _deadline Then Return
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+            f.DialogResult = DialogResult.Cancel
+        Next
     End Sub
 
     ''' <summary>Runs the first-run setup as a user would: the documents folder and agency 050.</summary>
