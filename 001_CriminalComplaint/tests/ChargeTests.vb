@@ -8,19 +8,10 @@ Imports PelteViaLib
 Public Class ChargeTests
     Inherits ProgramTestBase
 
-    ''' <summary>The main form after Create New, with the chooser left out of Ui.Seen.</summary>
-    Private Function Start() As frmComplaint
-        Dim form As frmComplaint = StartMainForm()
-        Ui.Seen.Clear()
-        Return form
-    End Function
-
     ''' <summary>Chooses a statute in the statute box and leaves the box, as a user does.</summary>
     Private Shared Sub PickStatute(ByVal form As frmComplaint, ByVal statuteId As String)
-        Dim box As QueryComboBox = CType(form.pnlOffense.Controls("cboStatuteDrop"), QueryComboBox)
-        box.QueryBoxSelectedItem = box.Controls.OfType(Of ComboBox)().Single().Items.Cast(Of QueryComboBoxItem)() _
-            .First(Function(i) i.ItemValue IsNot Nothing AndAlso CType(i.ItemValue, Statute).StatuteID = statuteId)
-        form.ActiveControl = box
+        SelectStatute(form, statuteId)
+        form.ActiveControl = form.pnlOffense.Controls("cboStatuteDrop")
         form.ActiveControl = form.dtChargeDate
     End Sub
 
@@ -54,7 +45,7 @@ Public Class ChargeTests
 
     <Test>
     Public Sub DataClipFillsDefendantFields()
-        Dim form As frmComplaint = Start()
+        Dim form As frmComplaint = StartMainForm()
         Dim insert As Action(Of Integer) =
             Sub(clip)
                 Ui.Answer(Sub(d)
@@ -75,7 +66,7 @@ Public Class ChargeTests
 
     <Test>
     Public Sub AddingAChargeTakesStatuteAndNarrativeIntoTheGrid()
-        Dim form As frmComplaint = Start()
+        Dim form As frmComplaint = StartMainForm()
         PickStatute(form, "720-5/12-3(a)(1)")
         Assert.That({form.lblClass.Text, form.lblCaseType.Text}, [Is].EqualTo({"A", "CM"}))
         Assert.That(form.btnEditNarrative.Enabled, [Is].True)
@@ -100,7 +91,7 @@ Public Class ChargeTests
 
     <Test>
     Public Sub CustomStatuteTakesItsFieldsFromSixPromptsAndSortsBySeverity()
-        Dim form As frmComplaint = Start()
+        Dim form As frmComplaint = StartMainForm()
         AddCharge(form, "720-5/21-3(a)(2)")
         PickStatute(form, "[CUSTOM]")
         ' Mono's InputBox is a plain form with one text box and OK as its accept button.
@@ -126,7 +117,7 @@ Public Class ChargeTests
 
     <Test>
     Public Sub ClearEmptiesTheChargeInput()
-        Dim form As frmComplaint = Start()
+        Dim form As frmComplaint = StartMainForm()
         PickStatute(form, "720-5/19-1(a)")
         Ui.Answer(Sub(d) CType(d, frmSetNarrative).btnSave.PerformClick())
         form.btnEditNarrative.PerformClick()
@@ -163,7 +154,7 @@ Public Class ChargeTests
 
     <Test>
     Public Sub ChargeReviewMovesEditsDeletesAndSaves()
-        Dim form As frmComplaint = Start()
+        Dim form As frmComplaint = StartMainForm()
         AddCharge(form, "720-5/19-1(a)")
         AddCharge(form, "720-5/12-3(a)(1)")
         AddCharge(form, "625-5/11-601(b)") ' rows: burglary class 2, battery class A, speeding (TR) class B
@@ -190,7 +181,7 @@ Public Class ChargeTests
 
     <Test>
     Public Sub ChargeReviewCancelKeepsChargesAndDeleteIconRemovesOne()
-        Dim form As frmComplaint = Start()
+        Dim form As frmComplaint = StartMainForm()
         AddCharge(form, "720-5/19-1(a)")
         AddCharge(form, "720-5/12-3(a)(1)")
         Ui.Answer(Sub(d)
@@ -211,7 +202,7 @@ Public Class ChargeTests
 
     <Test>
     Public Sub CoDefendantNamesAreKeptAndSaved()
-        Dim form As frmComplaint = Start()
+        Dim form As frmComplaint = StartMainForm()
         Ui.Answer(Sub(d)
                       ' As typed here: Enter in a text box gives Environment.NewLine.
                       CType(d, frmCoDefendants).txtCoDefendants.Text = "JANE DOE" & Environment.NewLine & "JIM ROE"
@@ -229,7 +220,7 @@ Public Class ChargeTests
 
     <Test>
     Public Sub CancellingCoDefendantsSetsNo()
-        Dim form As frmComplaint = Start()
+        Dim form As frmComplaint = StartMainForm()
         Ui.Answer(Sub(d) CType(d, frmCoDefendants).btnCancel.PerformClick())
         form.rdoCoDefYes.Checked = True
         Assert.That({form.rdoCoDefYes.Checked, form.rdoCoDefNo.Checked}, [Is].EqualTo({False, True}))
@@ -237,7 +228,7 @@ Public Class ChargeTests
 
     <Test>
     Public Sub VehicleStatuteNeedsVehicleInfoWhichIsSavedAndRemoved()
-        Dim form As frmComplaint = Start()
+        Dim form As frmComplaint = StartMainForm()
         form.txtReportNumber.Text = "ABCD-12-345678"
         form.txtDefFirst.Text = "JOHN"
         form.txtDefLast.Text = "SAMPLE"

@@ -1,5 +1,4 @@
 Imports CriminalComplaint
-Imports PelteViaLib
 
 ''' <summary>Jobs 3, 9, 11 and 12: the new/open chooser, saving, reopening a saved complaint, the error file.</summary>
 <TestFixture>
@@ -147,9 +146,7 @@ Public Class ComplaintFileTests
     End Function
 
     Private Shared Sub AddCharge(ByVal form As frmComplaint, ByVal statuteId As String, ByVal narrative As String)
-        Dim box As QueryComboBox = CType(form.pnlOffense.Controls("cboStatuteDrop"), QueryComboBox)
-        box.QueryBoxSelectedItem = CType(box.Controls(0), ComboBox).Items.Cast(Of QueryComboBoxItem)().
-            First(Function(i) i.DisplayValue.StartsWith(statuteId & " - "))
+        SelectStatute(form, statuteId)
         form.txtOffenseDesc.Text = narrative
         form.btnAddCharge.PerformClick()
     End Sub

@@ -1,7 +1,5 @@
 Imports System.Globalization
 Imports CriminalComplaint
-Imports LongFormComplaintLibrary
-Imports PelteViaLib
 
 ''' <summary>
 ''' Job 10: Preview, Print and Print + PDF of a complaint (CheckInput, the warrant or notice
@@ -23,14 +21,11 @@ Public Class OutputTests
         form.txtDefFirst.Text = "John"
         form.txtDefLast.Text = "Doe"
         form.txtComplainant.Text = "Det. Smith"
-        Dim box As QueryComboBox = CType(form.pnlOffense.Controls("cboStatuteDrop"), QueryComboBox)
         For Each id In statuteIds
-            box.QueryBoxSelectedItem = CType(box.Controls(0), ComboBox).Items.Cast(Of QueryComboBoxItem)().
-                First(Function(i) i.ItemValue IsNot Nothing AndAlso CType(i.ItemValue, Statute).StatuteID = id)
+            SelectStatute(form, id)
             form.txtOffenseDesc.Text = "narrative of " & id
             form.btnAddCharge.PerformClick()
         Next
-        Ui.Seen.Clear()
         Return form
     End Function
 

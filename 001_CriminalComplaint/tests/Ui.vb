@@ -154,7 +154,7 @@ Public MustInherit Class ProgramTestBase
 
     ''' <summary>
     ''' Starts the main form as the program does after setup, serving an unchanged statute file, and
-    ''' answers the start-up chooser with Create New.
+    ''' answers the start-up chooser with Create New, which is left out of Ui.Seen.
     ''' </summary>
     Protected Function StartMainForm() As frmComplaint
         CompleteFirstRunSetup()
@@ -163,6 +163,14 @@ Public MustInherit Class ProgramTestBase
         Ui.Answer(Sub(d) CType(d, frmChooseNewOpen).btnOK.PerformClick())
         form.Show()
         Ui.AssertAllAnswered()
+        Ui.Seen.Clear()
         Return form
     End Function
+
+    ''' <summary>Chooses the statute with this ID in the main form's statute box.</summary>
+    Protected Shared Sub SelectStatute(ByVal form As frmComplaint, ByVal statuteId As String)
+        Dim box As PelteViaLib.QueryComboBox = CType(form.pnlOffense.Controls("cboStatuteDrop"), PelteViaLib.QueryComboBox)
+        box.QueryBoxSelectedItem = box.Controls.OfType(Of ComboBox)().Single().Items.Cast(Of PelteViaLib.QueryComboBoxItem)() _
+            .First(Function(i) i.ItemValue IsNot Nothing AndAlso CType(i.ItemValue, LongFormComplaintLibrary.Statute).StatuteID = statuteId)
+    End Sub
 End Class
