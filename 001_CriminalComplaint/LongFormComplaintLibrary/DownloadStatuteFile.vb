@@ -15,10 +15,7 @@ Public Module DownloadStatuteFile
     ''' A failure to reach the server is thrown to the caller.
     ''' </summary>
     Public Function CheckForNewStatuteFile(ByVal path As String) As String
-        Dim serverFile As Byte()
-        Using client As New WebClient
-            serverFile = client.DownloadData(ConfigurationManager.AppSettings("StatuteUpdateUrl"))
-        End Using
+        Dim serverFile As Byte() = ServerStatuteFile()
         Dim localFile As Byte() = File.ReadAllBytes(path & GetLists.StatuteFileName)
 
         If serverFile.SequenceEqual(localFile) Then
@@ -33,15 +30,17 @@ Public Module DownloadStatuteFile
     ''' </summary>
     Public Function DownloadStatuteFile(ByVal path As String) As String
         Try
-            Dim serverFile As Byte()
-            Using client As New WebClient
-                serverFile = client.DownloadData(ConfigurationManager.AppSettings("StatuteUpdateUrl"))
-            End Using
-            File.WriteAllBytes(path & GetLists.StatuteFileName, serverFile)
+            File.WriteAllBytes(path & GetLists.StatuteFileName, ServerStatuteFile())
             Return "Statute data file has been updated!"
         Catch ex As Exception
             Return "Error updating the statute data file: " & ex.Message
         End Try
+    End Function
+
+    Private Function ServerStatuteFile() As Byte()
+        Using client As New WebClient
+            Return client.DownloadData(ConfigurationManager.AppSettings("StatuteUpdateUrl"))
+        End Using
     End Function
 
 End Module
