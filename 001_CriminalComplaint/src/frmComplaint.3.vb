@@ -228,18 +228,23 @@ Partial Public Class frmComplaint
                 'Go to an existing complaint
                 Me.Hide()
                 OpenExistingComplaintDialog = New frmChooseNewOpen(DefaultToCreateNew:=False, IsOpeningApp:=True)
-                OpenExistingComplaintDialog.ShowDialog()
-                'We probably don't want to check anything here, the Open Complaint Screen
-                'should take care of displaying the existing complaint and what not.
+                ' The chooser opens a picked complaint itself. Create New empties this form, and
+                ' any result but OK ends the program, as the start-up chooser does.
+                If OpenExistingComplaintDialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+                    gUserWantsToExit = True
+                    Me.Close()
+                ElseIf OpenExistingComplaintDialog.CREATE_NEW_COMPLAINT Then
+                    ResetForm()
+                End If
 
         End Select
 
     End Sub
 
     ''' <summary>
-    ''' Returns True only when every field rule passes, each vehicle statute has full vehicle data,
-    ''' and at least one charge has a severity value of 7 or below. The default False is returned
-    ''' after a message from the first stage that fails.
+    ''' Returns True only when every field rule passes, each vehicle statute has vehicle data (only
+    ''' Make may be empty), and at least one charge has a severity value of 7 or below. The default
+    ''' False is returned after a message from the first stage that fails.
     ''' </summary>
     Private Function CheckInput() As Boolean
 
@@ -362,8 +367,6 @@ Partial Public Class frmComplaint
                     _VehicleInfo.RegistrationYear = 0 OrElse _
                     _VehicleInfo.VehicleType Is Nothing OrElse _
                     _VehicleInfo.VehicleType.Length = 0 OrElse _
-                    _VehicleInfo.Make Is Nothing OrElse _
-                    _VehicleInfo.Make.Length = 0 OrElse _
                     _VehicleInfo.VehicleYear = 0 OrElse _
                     _VehicleInfo.VIN Is Nothing OrElse _
                     _VehicleInfo.VIN.Length = 0 Then
@@ -951,7 +954,7 @@ Partial Public Class frmComplaint
             Else
                 _VehicleInfo.LicensePlateState = VehicleInfoDlg.cboPlateState.Text.Trim
             End If
-            _VehicleInfo.Make = CStr(VehicleInfoDlg.cboMake.SelectedItem)
+            _VehicleInfo.Make = VehicleInfoDlg.cboMake.Text
             'IsNumeric is nasty, and evil, but oh-so-convenient.
             If IsNumeric(VehicleInfoDlg.cboRegYear.SelectedItem) Then
                 _VehicleInfo.RegistrationYear = CInt(VehicleInfoDlg.cboRegYear.SelectedItem)

@@ -67,6 +67,9 @@ Public Module mdlMain
                 Catch ex As Exception
 
                 End Try
+                ' Application.Exit returns here, where the main form is still being built, so End
+                ' stops the program before the empty agency is read.
+                End
             End If
         End If
 

@@ -241,7 +241,6 @@ Public Class ChargeTests
                       v.txtLicensePlate.Text = "AB 1234"
                       v.cboRegYear.SelectedItem = "2024"
                       v.cboVehYear.SelectedItem = "2015"
-                      v.cboMake.SelectedItem = "FORD"
                       v.txtVIN.Text = "1FAFP40634F172825"
                       v.btnSave.PerformClick()
                   End Sub, Ui.Reply(DialogResult.Yes))
@@ -250,8 +249,16 @@ Public Class ChargeTests
         Assert.That(Ui.Seen.Select(Function(s) s.Split(":"c)(0)), [Is].EqualTo({"Vehicle Info Missing", "Vehicle Info - Criminal Complaint", "Confirm Vehicle Info"}))
         Dim v2 As VehicleFields = form._VehicleInfo
         Assert.That({v2.LicensePlateNumber, v2.LicensePlateState, v2.VehicleType, v2.Make, v2.VIN},
-                    [Is].EqualTo({"AB 1234", "ILLINOIS", "PASSENGER CAR", "FORD", "1FAFP40634F172825"}))
+                    [Is].EqualTo({"AB 1234", "ILLINOIS", "PASSENGER CAR", "", "1FAFP40634F172825"}))
         Assert.That({v2.RegistrationYear, v2.VehicleYear}, [Is].EqualTo({2024, 2015}))
+
+        ' Make is the one vehicle field that may stay empty: the output goes ahead, and the XML is
+        ' written whole with an empty make.
+        Ui.Answer(Ui.Reply(DialogResult.No), Sub(d) CType(d, dlgTaskSelection).btnStay.PerformClick())
+        form.btnPreview.PerformClick()
+        Dim baseName As String = Path.Combine(Documents, "CriminalComplaint/Report{0}/" & Today.ToString("yyyy-MM-dd") & "_SAMPLE_JOHN_ABCD-12-345678")
+        Assert.That(File.Exists(String.Format(baseName, "PDF") & "-Chg01.pdf"))
+        Assert.That(File.ReadAllText(String.Format(baseName, "XML") & ".xml"), Does.Contain("<VehMake></VehMake>").And.Contain("</CriminalComplaint>"))
         ' Both icons are the same blank placeholder, so only the change of image shows.
         Dim savedIcon As Image = form.btnVehicleInfo.Image
         Assert.That(savedIcon, [Is].Not.SameAs(emptyIcon))

@@ -114,10 +114,34 @@ Public Class ComplaintFileTests
         Assert.That(listed.Single(), Does.EndWith(" - ABCD-26-000123 - DOE, JOHN"))
         Assert.That(form.Visible And form.txtDefLast.Text = "DOE", [Is].True)
 
+        ' Open another, then Create New there: the form is emptied.
+        Dim fillIn As Action = Sub()
+                                   form.txtDefLast.Text = "DOE" : form.txtDefFirst.Text = "JOHN"
+                                   form.txtReportNumber.Text = "ABCD-26-000123"
+                               End Sub
+        Dim empty As Func(Of String) = Function() form.txtDefLast.Text & form.txtDefFirst.Text & form.txtReportNumber.Text.Trim(" "c, "-"c)
+        Ui.Answer(Sub(d) CType(d, dlgTaskSelection).btnLoad.PerformClick(),
+                  Sub(d)
+                      CType(d, frmChooseNewOpen).rdoCreateNew.Checked = True
+                      CType(d, frmChooseNewOpen).btnOK.PerformClick()
+                  End Sub)
+        form.btnSave.PerformClick()
+        Assert.That(form.Visible, [Is].True)
+        Assert.That(empty(), [Is].Empty)
+
         ' New complaint: the form is emptied.
+        fillIn()
         Ui.Answer(Sub(d) CType(d, dlgTaskSelection).btnClear.PerformClick())
         form.btnSave.PerformClick()
-        Assert.That(form.txtDefLast.Text & form.txtDefFirst.Text & form.txtReportNumber.Text.Trim(" "c, "-"c), [Is].Empty)
+        Assert.That(empty(), [Is].Empty)
+
+        ' Open another, then Cancel there and Yes: the program ends, as at start-up.
+        fillIn()
+        Ui.Answer(Sub(d) CType(d, dlgTaskSelection).btnLoad.PerformClick(),
+                  Sub(d) CType(d, frmChooseNewOpen).btnCancel.PerformClick(), Ui.Reply(DialogResult.Yes))
+        form.btnSave.PerformClick()
+        Assert.That(Ui.Seen.Last(), Does.StartWith("Cancel: Are you sure you want to cancel and exit"))
+        Assert.That(form.IsDisposed And mdlMain.gUserWantsToExit, [Is].True)
     End Sub
 
     ''' <summary>What the form shows: every input control, the charge rows, co-defendants and vehicle.</summary>
