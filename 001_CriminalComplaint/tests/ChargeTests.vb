@@ -254,8 +254,9 @@ Public Class ChargeTests
 
         ' Make is the one vehicle field that may stay empty: the output goes ahead, and the XML is
         ' written whole with an empty make.
-        Ui.Answer(Ui.Reply(DialogResult.No), Sub(d) CType(d, dlgTaskSelection).btnStay.PerformClick())
+        Ui.Answer(Ui.Reply(DialogResult.No), Ui.Reply(DialogResult.OK), Sub(d) CType(d, dlgTaskSelection).btnStay.PerformClick())
         form.btnPreview.PerformClick()
+        Assert.That(Ui.Seen.Last(), [Is].EqualTo("Report Generated"))
         Dim baseName As String = Path.Combine(Documents, "CriminalComplaint/Report{0}/" & Today.ToString("yyyy-MM-dd") & "_SAMPLE_JOHN_ABCD-12-345678")
         Assert.That(File.Exists(String.Format(baseName, "PDF") & "-Chg01.pdf"))
         Assert.That(File.ReadAllText(String.Format(baseName, "XML") & ".xml"), Does.Contain("<VehMake></VehMake>").And.Contain("</CriminalComplaint>"))
