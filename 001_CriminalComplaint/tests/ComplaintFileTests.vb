@@ -31,6 +31,12 @@ Public Class ComplaintFileTests
                End Sub
     End Function
 
+    ''' <summary>A step that chooses Create New in the chooser.</summary>
+    Private Shared ReadOnly CreateNew As Action(Of Form) = Sub(d)
+                                                               CType(d, frmChooseNewOpen).rdoCreateNew.Checked = True
+                                                               CType(d, frmChooseNewOpen).btnOK.PerformClick()
+                                                           End Sub
+
     <Test>
     Public Sub ChooserListsSavedComplaintsNewestFirstAndOpensTheChosenOne()
         CompleteFirstRunSetup()
@@ -57,10 +63,7 @@ Public Class ComplaintFileTests
         Assert.That(form.txtDefLast.Text, [Is].EqualTo("POE"))
 
         ' Create New there empties the form.
-        Ui.Answer(Sub(d)
-                      CType(d, frmChooseNewOpen).rdoCreateNew.Checked = True
-                      CType(d, frmChooseNewOpen).btnOK.PerformClick()
-                  End Sub)
+        Ui.Answer(CreateNew)
         form.btnOpenExisting.PerformClick()
         Assert.That(form.txtDefLast.Text & form.txtReportNumber.Text.Trim(" "c, "-"c), [Is].Empty)
     End Sub
@@ -120,11 +123,7 @@ Public Class ComplaintFileTests
                                    form.txtReportNumber.Text = "ABCD-26-000123"
                                End Sub
         Dim empty As Func(Of String) = Function() form.txtDefLast.Text & form.txtDefFirst.Text & form.txtReportNumber.Text.Trim(" "c, "-"c)
-        Ui.Answer(Sub(d) CType(d, dlgTaskSelection).btnLoad.PerformClick(),
-                  Sub(d)
-                      CType(d, frmChooseNewOpen).rdoCreateNew.Checked = True
-                      CType(d, frmChooseNewOpen).btnOK.PerformClick()
-                  End Sub)
+        Ui.Answer(Sub(d) CType(d, dlgTaskSelection).btnLoad.PerformClick(), CreateNew)
         form.btnSave.PerformClick()
         Assert.That(form.Visible, [Is].True)
         Assert.That(empty(), [Is].Empty)
