@@ -38,6 +38,8 @@ Public Class CustomSteps
         ' FolderBrowserDialog needs a single-threaded apartment, so it runs on its own STA thread.
         ' Join blocks the form until the dialog closes, which makes chosenPath ready to read on
         ' the next line.
+        ' Starting from the box's text keeps a typed folder when the dialog is cancelled.
+        chosenPath = txtTarget.Text
         Dim t As New Thread(New System.Threading.ThreadStart(AddressOf Me.DoWork))
         t.SetApartmentState(System.Threading.ApartmentState.STA)
         t.Start()
@@ -56,8 +58,7 @@ Public Class CustomSteps
         Dim result = chooser.ShowDialog()
 
         If result = Windows.Forms.DialogResult.OK Then
-            ' chosenPath changes only on OK. Cancelling the dialog keeps the previous value, which
-            ' starts as the documents folder set in Load.
+            ' chosenPath changes only on OK. Cancelling the dialog keeps the folder in the box.
             chosenPath = chooser.SelectedPath
         End If
     End Sub

@@ -7,7 +7,7 @@ Public Class frmChargeReview
     Private _MouseDownRow As Integer
     Private _MouseUpRow As Integer
     Private _SelectedCharge As ChargeFields
-    Private _SelectedChargeIndex As Integer
+    Private _SelectedChargeIndex As Integer = -1
     Private _LocalChargeList As List(Of ChargeFields)
 
     ''' <summary>
@@ -32,7 +32,8 @@ Public Class frmChargeReview
         _LocalChargeList = DirectCast(oSerializer.Deserialize(sr), List(Of ChargeFields))
         sr.Close()
 
-        ' Preset to No so that any way of closing except a confirmed save reports No.
+        ' ShowDialog clears this preset, so the close box reports Cancel. The caller acts only on
+        ' Yes, which a confirmed save alone gives.
         Me.DialogResult = Windows.Forms.DialogResult.No
 
         If SelectedChargeIndex >= 0 Then
@@ -105,7 +106,8 @@ Public Class frmChargeReview
             _MouseUpRow = e.RowIndex
 
             ''reorder the charge order list, then re-populate the datagrid...
-            If _MouseDownRow >= 0 AndAlso _MouseDownRow <> _MouseUpRow Then
+            ' A drop on the column header gives row -1 and moves nothing.
+            If _MouseDownRow >= 0 AndAlso _MouseUpRow >= 0 AndAlso _MouseDownRow <> _MouseUpRow Then
 
                 ' The charge checked is the one that would end up first. Dragging row 0 to row 3
                 ' checks list(1), the new top. Dragging row 3 to row 0 checks list(3), the charge
@@ -236,6 +238,11 @@ Public Class frmChargeReview
                 ' in step.
                 _LocalChargeList.Remove(_SelectedCharge)
                 dgCharges.Rows.RemoveAt(dgCharges.SelectedRows(0).Index)
+                ' The charges left are numbered 1 to n again, as the drag code expects.
+                For i As Integer = 0 To _LocalChargeList.Count - 1
+                    _LocalChargeList(i).ChargeOrderNum = i + 1
+                    dgCharges.Rows(i).Cells(0).Value = i + 1
+                Next
                 ' With nothing selected, the detail fields are blanked and Remove stays disabled
                 ' until a new row is picked.
                 dgCharges.ClearSelection()

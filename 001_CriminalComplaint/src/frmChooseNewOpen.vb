@@ -18,8 +18,8 @@ Public Class frmChooseNewOpen
         ' Cancel asks before it closes (btnCancel_Click), so the button must not close the form itself.
         btnCancel.DialogResult = Windows.Forms.DialogResult.None
 
-        ' Checking this runs rdoOpenExisting_CheckedChanged, so the list is filled here and again
-        ' in Load. PopulateExisting clears it first, so nothing is duplicated.
+        ' Checking this runs rdoOpenExisting_CheckedChanged, which fills the list, so Load fills
+        ' it only when Create New is the default.
         If DefaultToCreateNew = False Then
             rdoOpenExisting.Checked = True
         End If
@@ -27,7 +27,7 @@ Public Class frmChooseNewOpen
     End Sub
 
     Private Sub frmChooseNewOpen_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        PopulateExisting()
+        If Not rdoOpenExisting.Checked Then PopulateExisting()
     End Sub
 
     Private Sub rdoOpenExisting_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoOpenExisting.CheckedChanged
@@ -51,7 +51,8 @@ Public Class frmChooseNewOpen
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
-        mdlMain.gComplaintForm.Show()
+        ' The main form shows again only for a choice this dialog accepts.
+        If rdoCreateNew.Checked OrElse lstPreviousComplaints.SelectedIndex >= 0 Then mdlMain.gComplaintForm.Show()
 
         If rdoCreateNew.Checked = True Then
             Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -107,8 +108,11 @@ Public Class frmChooseNewOpen
                     Dim Parts() As String = FileNameOnly.Split(New Char() {CChar("_")})
                     Dim NewComplaint As ExistingComplaint
                     ' With three parts the last one loses ".xml" and the fourth value is empty.
-                    ' Fewer than three parts, or a first part CDate cannot read, throws.
-                    If Parts.Length >= 4 Then
+                    ' A file with fewer than three parts, or a first part that is not a date, is
+                    ' not a saved complaint and is skipped.
+                    If Parts.Length < 3 OrElse Not IsDate(Parts(0).Replace("\", "")) Then
+                        Continue For
+                    ElseIf Parts.Length >= 4 Then
                         NewComplaint = New ExistingComplaint(File, IO.File.GetCreationTime(File), IO.File.GetLastWriteTime(File), CDate(Parts(0).Replace("\", "")), Parts(1), Parts(2).Replace("\", ""), Parts(3).Replace(".xml", ""))
                     Else
                         NewComplaint = New ExistingComplaint(File, IO.File.GetCreationTime(File), IO.File.GetLastWriteTime(File), CDate(Parts(0).Replace("\", "")), Parts(1), Parts(2).Replace(".xml", ""), "")

@@ -31,7 +31,7 @@ Public Class frmCoDefendants
             Exit Sub
         Else
             ' Lines end in CR LF, or in LF alone under Mono. "A" CR LF "B" CR LF gives "A", "B" and
-            ' a final empty entry.
+            ' a final empty entry, which is not kept as a name.
             ArrLines = txtCoDefendants.Text.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
         End If
         If ArrLines.Length = 0 Then
@@ -40,7 +40,7 @@ Public Class frmCoDefendants
         Else
             CoDefendants = New List(Of String)
             For Each Line As String In ArrLines
-                CoDefendants.Add(Line.Trim)
+                If Line.Trim.Length > 0 Then CoDefendants.Add(Line.Trim)
             Next
             ' This replaces any earlier list. Setting DialogResult ends a ShowDialog call.
             Me.DialogResult = Windows.Forms.DialogResult.OK

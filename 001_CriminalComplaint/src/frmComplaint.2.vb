@@ -112,12 +112,14 @@ Partial Public Class frmComplaint
         Dim ExistingComplaint As New StreamReader(ChosenComplaint.FilePath, True)
 
         If ExistingComplaint IsNot Nothing Then
-            Dim str As String = ExistingComplaint.ReadLine()
+            Dim str As String = Net.WebUtility.HtmlDecode(ExistingComplaint.ReadLine())
             Dim cf As ChargeFields
             ' The line read before the loop is the one handled in the body, and the next line is
-            ' read only at the bottom, after the Try block. Every tag branch ends with Exit Try,
-            ' so each line is matched by one tag only: the first check that matches wins.
-            Do While (Not ExistingComplaint.EndOfStream)
+            ' read only at the bottom, after the Try block, so the loop ends when that read finds
+            ' the end of the file. Every tag branch ends with Exit Try, so each line is matched by
+            ' one tag only: the first check that matches wins. Each line is read with the &amp;,
+            ' &lt; and &gt; that ExportToXML writes turned back into &, < and >.
+            Do While str IsNot Nothing
                 Try
                     If str.Contains("<AOBadge>") Then
                         txtBadgeNumber.Text = str.Replace("<AOBadge>", "").Replace("</AOBadge>", "").Trim
@@ -382,7 +384,7 @@ Partial Public Class frmComplaint
                         Exit Try
                     End If
                     If str.Contains("<ChargeList>") Then
-                        str = ExistingComplaint.ReadLine()
+                        str = Net.WebUtility.HtmlDecode(ExistingComplaint.ReadLine())
                         ' At the end of the file ReadLine returns Nothing, so Contains throws. The
                         ' catch then ends the charge list, and any charges not yet closed by
                         ' </Charge> are dropped.
@@ -407,7 +409,7 @@ Partial Public Class frmComplaint
                                 If Not str.Contains("</DescriptionOfOffense>") Then
                                     Dim counter As Integer = 0
                                     Do
-                                        str = ExistingComplaint.ReadLine()
+                                        str = Net.WebUtility.HtmlDecode(ExistingComplaint.ReadLine())
                                         cf.DescriptionOfOffense &= vbCrLf & str.Replace("<DescriptionOfOffense>", "").Replace("</DescriptionOfOffense>", "").Trim()
                                         counter += 1
                                     Loop While Not str.Contains("</DescriptionOfOffense>") AndAlso counter <= 10
@@ -417,7 +419,7 @@ Partial Public Class frmComplaint
                             ElseIf str.Contains("<CaseType>") Then
                                 cf.CaseType = str.Replace("<CaseType>", "").Replace("</CaseType>", "").Trim()
                             End If
-                            str = ExistingComplaint.ReadLine()
+                            str = Net.WebUtility.HtmlDecode(ExistingComplaint.ReadLine())
                         Loop
                         'Sort the list.
                         If gCitationData.ChargeList IsNot Nothing AndAlso gCitationData.ChargeList.Count > 0 Then
@@ -432,7 +434,7 @@ Partial Public Class frmComplaint
                 Catch ex As Exception
                     'something went wrong here.
                 End Try
-                str = ExistingComplaint.ReadLine
+                str = Net.WebUtility.HtmlDecode(ExistingComplaint.ReadLine())
             Loop
         End If
         ExistingComplaint.Close()

@@ -466,7 +466,7 @@ Partial Public Class frmComplaint
             dtCourtDate.Focus()
         Else
             dtCourtDate.Enabled = False
-            cboCourtTime.SelectedText = ""
+            cboCourtTime.Text = ""
             cboCourtTime.Enabled = False
         End If
     End Sub
@@ -608,6 +608,8 @@ Partial Public Class frmComplaint
                             "Missing Input",
                             MessageBoxButtons.OK,
                             MessageBoxIcon.Warning)
+            ' Nothing was added, so the input stays for the user to correct.
+            Exit Sub
         End If
 
         'Clear the Charge Input fields if we have some charges.
@@ -794,8 +796,8 @@ Partial Public Class frmComplaint
                 End If
             End If
 
-        ElseIf e.ColumnIndex = (6) Then
-            'User has clicked delete
+        ElseIf e.ColumnIndex = (6) AndAlso e.RowIndex >= 0 Then
+            'User has clicked delete (the header cell, row -1, deletes nothing)
             'Confirm deletion?
             If MessageBox.Show("Are you sure you want to delete charge #" & e.RowIndex + 1 & _
                                " (" & dgCharges.Rows(e.RowIndex).Cells(1).Value & ")?",
@@ -815,6 +817,12 @@ Partial Public Class frmComplaint
                         gCitationData.ChargeList.Remove(ChargeToDelete)
                         'Delete the row on the chargeDGV
                         dgCharges.Rows.Remove(dgCharges.Rows(e.RowIndex))
+                        ' The charges left are numbered 1 to n again, so no gap is saved or
+                        ' handed to the review screen.
+                        For i As Integer = 0 To gCitationData.ChargeList.Count - 1
+                            gCitationData.ChargeList(i).ChargeOrderNum = i + 1
+                            dgCharges.Rows(i).Cells(0).Value = i + 1
+                        Next
                         dgCharges.Refresh()
                         Exit For
                     End If
@@ -959,7 +967,7 @@ Partial Public Class frmComplaint
             If IsNumeric(VehicleInfoDlg.cboRegYear.SelectedItem) Then
                 _VehicleInfo.RegistrationYear = CInt(VehicleInfoDlg.cboRegYear.SelectedItem)
             End If
-            _VehicleInfo.VehicleType = CStr(VehicleInfoDlg.cboVehicleType.SelectedItem)
+            _VehicleInfo.VehicleType = VehicleInfoDlg.cboVehicleType.Text
             'IsNumeric is nasty, and evil, but oh-so-convenient.
             If IsNumeric(VehicleInfoDlg.cboVehYear.SelectedItem) Then
                 _VehicleInfo.VehicleYear = CInt(VehicleInfoDlg.cboVehYear.SelectedItem)

@@ -25,12 +25,11 @@ Public Class frmSetNarrative
             'Also, force all instances of multiple consecutive red asterisks in the narrative to red so a saved narrative isn't confusing if edited later outside
             '                         the application
             txtNarrative.SelectionStart = txtNarrative.Find("*")
+            txtNarrative.SelectionLength = txtNarrative.TextLength - txtNarrative.SelectionStart
             txtNarrative.SelectionColor = Color.Red
-            ' \cf1 and \cf0 are RTF color-table switches, so these runs show red only if table
-            ' entry 1 is red.
-            txtNarrative.Rtf = txtNarrative.Rtf.Replace("**", "\cf1 **\cf0").Replace("***", "\cf1 ***\cf0").Replace("****", "\cf1 ****\cf0") _
-                               .Replace("*****", "\cf1 *****\cf0").Replace("******", "\cf1 ******\cf0") _
-                               .Replace("*******", "\cf1 *******\cf0")
+            ' \cf1 and \cf0 are RTF color-table switches; the red above makes table entry 1 red.
+            ' Each whole run of two or more asterisks is wrapped once, so a longer run is not split.
+            txtNarrative.Rtf = System.Text.RegularExpressions.Regex.Replace(txtNarrative.Rtf, "\*{2,}", "\cf1 $0\cf0")
             txtNarrative.Refresh()
         Catch ex As Exception
             'It's possible no asterisk was found, so just ignore the error

@@ -76,11 +76,11 @@ Public Class frmVehicleInfo
 
         'Licence info
         sng_ConfirmText = sng_ConfirmText & "Plate: " & sngLicPlate_State & " " & txtLicensePlate.Text & vbNewLine
-        ' Reg year, vehicle type and vehicle year are read without a null check, so each list
-        ' needs a selection by now. Only Make may be empty.
-        sng_ConfirmText = sng_ConfirmText & "Reg Year: " & cboRegYear.SelectedItem.ToString & vbNewLine
-        sng_ConfirmText = sng_ConfirmText & cboVehicleType.SelectedItem.ToString & vbNewLine
-        sng_ConfirmText = sng_ConfirmText & cboVehYear.SelectedItem.ToString
+        ' Reg year, vehicle type and vehicle year show empty when a reopened complaint's value is
+        ' not in their list; the complaint's check then asks for them.
+        sng_ConfirmText = sng_ConfirmText & "Reg Year: " & cboRegYear.Text & vbNewLine
+        sng_ConfirmText = sng_ConfirmText & cboVehicleType.Text & vbNewLine
+        sng_ConfirmText = sng_ConfirmText & cboVehYear.Text
 
         'Line below only needed if a Make has been selected
         If cboMake.SelectedItem Is Nothing = False Then

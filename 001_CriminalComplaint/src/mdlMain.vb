@@ -459,10 +459,12 @@ Public Module mdlMain
                     Dim repDocWarr As New WarrantOfArrest
                     repDocWarr.SetDataSource(cData)
                     repDocWarr.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, ExtraReportPDFFileName)
+                    repDocWarr.Close()
                 Else
                     Dim repDocNoTicket As New NoticeOfArrestWithoutWarrant
                     repDocNoTicket.SetDataSource(cData)
                     repDocNoTicket.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, ExtraReportPDFFileName)
+                    repDocNoTicket.Close()
                 End If
 
                 If ExportMethod = OutputOption.PDF Then
@@ -484,7 +486,8 @@ Public Module mdlMain
                         ' PrintAndPDF keeps the file.
                         Threading.Thread.Sleep(3000)
                         File.Delete(ExtraReportPDFFileName)
-                        p.Close()
+                        ' Start gives Nothing when the file went to a viewer that was already running.
+                        If p IsNot Nothing Then p.Close()
                     End If
                 End If
             End If
@@ -506,6 +509,8 @@ Public Module mdlMain
         Dim repDoc As New LongFormComplaint
         repDoc.SetDataSource(complaintData)
         repDoc.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, PDFFileName)
+        ' Closing releases the report engine's job, which would otherwise stay open per export.
+        repDoc.Close()
 
         If ExportMethod = OutputOption.PDF Then
             StartShell(New ProcessStartInfo(PDFFileName))
@@ -524,7 +529,7 @@ Public Module mdlMain
                 ' print handler open it. PrintAndPDF keeps the file.
                 Threading.Thread.Sleep(3000)
                 File.Delete(PDFFileName)
-                p.Close()
+                If p IsNot Nothing Then p.Close()
             End If
         End If
     End Sub
@@ -562,7 +567,7 @@ Public Module mdlMain
                 'check for list of charges, an array, or the co-defendant list
                 If Not p.Name = "ChargeList" AndAlso Not p.Name = "ChargeArray" AndAlso Not p.Name = "CoDefendantList" AndAlso Not p.Name = "VehicleInfo" Then
                     'writes tag + value + close tag
-                    writer.WriteLine(vbTab + "<" + p.Name + ">" & p.GetValue(reportData, Nothing) & "</" & p.Name & ">")
+                    writer.WriteLine(vbTab + "<" + p.Name + ">" & XmlText(p.GetValue(reportData, Nothing)) & "</" & p.Name & ">")
                 ElseIf p.Name = "ChargeList" Then
                     writer.WriteLine(vbTab + "<ChargeList>")
                     Dim lst As List(Of ChargeFields) = p.GetValue(reportData, Nothing)
@@ -571,7 +576,7 @@ Public Module mdlMain
                         Dim chargePInfo As System.Reflection.PropertyInfo() = chargeType.GetProperties
                         writer.WriteLine(vbTab + vbTab + "<Charge>")
                         For Each chargeP As System.Reflection.PropertyInfo In chargePInfo
-                            writer.WriteLine(vbTab + vbTab + vbTab + "<" + chargeP.Name + ">" & chargeP.GetValue(charge, Nothing) & "</" & chargeP.Name & ">")
+                            writer.WriteLine(vbTab + vbTab + vbTab + "<" + chargeP.Name + ">" & XmlText(chargeP.GetValue(charge, Nothing)) & "</" & chargeP.Name & ">")
                         Next
                         writer.WriteLine(vbTab + vbTab + "</Charge>")
                     Next
@@ -588,16 +593,16 @@ Public Module mdlMain
                             coDefText = coDefText.Substring(0, coDefText.Length - 2)
                         End If
                     End If
-                    writer.WriteLine("<CoDefendantList>" + coDefText + "</CoDefendantList>")
+                    writer.WriteLine("<CoDefendantList>" + XmlText(coDefText) + "</CoDefendantList>")
                 ElseIf p.Name = "VehicleInfo" AndAlso Not reportData.VehicleInfo Is Nothing Then
                     ' With no vehicle, no vehicle elements are written at all.
-                    writer.WriteLine(vbTab + "<VehLicensePlateNum>" + reportData.VehicleInfo.LicensePlateNumber.ToUpper + "</VehLicensePlateNum>")
-                    writer.WriteLine(vbTab + "<VehLicensePlateState>" + reportData.VehicleInfo.LicensePlateState.ToUpper + "</VehLicensePlateState>")
+                    writer.WriteLine(vbTab + "<VehLicensePlateNum>" + XmlText(reportData.VehicleInfo.LicensePlateNumber.ToUpper) + "</VehLicensePlateNum>")
+                    writer.WriteLine(vbTab + "<VehLicensePlateState>" + XmlText(reportData.VehicleInfo.LicensePlateState.ToUpper) + "</VehLicensePlateState>")
                     writer.WriteLine(vbTab + "<VehRegYear>" + reportData.VehicleInfo.RegistrationYear.ToString("0000") + "</VehRegYear>")
-                    writer.WriteLine(vbTab + "<VehType>" + reportData.VehicleInfo.VehicleType.ToUpper + "</VehType>")
-                    writer.WriteLine(vbTab + "<VehMake>" + reportData.VehicleInfo.Make.ToUpper + "</VehMake>")
+                    writer.WriteLine(vbTab + "<VehType>" + XmlText(reportData.VehicleInfo.VehicleType.ToUpper) + "</VehType>")
+                    writer.WriteLine(vbTab + "<VehMake>" + XmlText(reportData.VehicleInfo.Make.ToUpper) + "</VehMake>")
                     writer.WriteLine(vbTab + "<VehYear>" & reportData.VehicleInfo.VehicleYear & "</VehYear>")
-                    writer.WriteLine(vbTab + "<VehVIN>" + reportData.VehicleInfo.VIN.ToUpper + "</VehVIN>")
+                    writer.WriteLine(vbTab + "<VehVIN>" + XmlText(reportData.VehicleInfo.VIN.ToUpper) + "</VehVIN>")
                 End If
             Next
 
@@ -613,6 +618,14 @@ Public Module mdlMain
                 writer = Nothing
             End If
         End Try
+    End Function
+
+    ''' <summary>
+    ''' The value as element text, with the ampersand and the angle brackets, which XML text may not
+    ''' hold as they are, written as entities. Nothing gives "".
+    ''' </summary>
+    Private Function XmlText(ByVal value As Object) As String
+        Return ("" & value).Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;")
     End Function
 
     ''' <summary>
@@ -742,12 +755,13 @@ Public Module mdlMain
                     strHrMiSe &= ":" & Trim(strTimeParts(1)) & ":00"
                 Else
                     If InStr(TheTime, "PM") Then
-                        ' "PM" adds 12 to the hour, and Left keeps the two minute digits and drops
-                        ' the suffix: "2:30 PM" gives "14:30:00".
-                        strHrMiSe = String.Format("{0:00}", CInt(strTimeParts(0)) + 12)
+                        ' "PM" adds 12 to the hour below 12, and Left keeps the two minute digits and
+                        ' drops the suffix: "2:30 PM" gives "14:30:00", "12:15 PM" gives "12:15:00".
+                        strHrMiSe = String.Format("{0:00}", CInt(strTimeParts(0)) Mod 12 + 12)
                         strHrMiSe &= ":" & Left(strTimeParts(1), 2) & ":00"
                     Else
-                        strHrMiSe = String.Format("{0:00}", strTimeParts(0))
+                        ' The hour is padded to two digits, and "12:15 AM" gives "00:15:00".
+                        strHrMiSe = String.Format("{0:00}", If(InStr(TheTime, "AM") > 0, CInt(strTimeParts(0)) Mod 12, CInt(strTimeParts(0))))
                         strHrMiSe &= ":" & Left(strTimeParts(1), 2) & ":00"
                     End If
                 End If

@@ -37,10 +37,16 @@ Public Class ChargeTests
         GetType(DataGridView).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {e})
     End Sub
 
+    ''' <summary>Runs a form's grid handler itself, for a header cell (row -1), which Mono's grid does not pass on.</summary>
+    Private Shared Sub OnHeader(ByVal form As Form, ByVal handler As String, ByVal e As EventArgs)
+        form.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {Nothing, e})
+    End Sub
+
     Private Shared Sub Drag(ByVal review As frmChargeReview, ByVal fromRow As Integer, ByVal toRow As Integer)
         Dim mouse As New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)
         Raise(review.dgCharges, "OnCellMouseDown", New DataGridViewCellMouseEventArgs(1, fromRow, 0, 0, mouse))
-        Raise(review.dgCharges, "OnCellMouseUp", New DataGridViewCellMouseEventArgs(1, toRow, 0, 0, mouse))
+        Dim up As New DataGridViewCellMouseEventArgs(1, toRow, 0, 0, mouse)
+        If toRow < 0 Then OnHeader(review, "dgCharges_CellMouseUp", up) Else Raise(review.dgCharges, "OnCellMouseUp", up)
     End Sub
 
     <Test>
@@ -87,6 +93,17 @@ Public Class ChargeTests
         Assert.That(gCitationData.ChargeList.Single().DescriptionOfOffense, Does.StartWith("knowingly without legal justification"))
         Assert.That({form.txtOffenseDesc.Text, form.lblClass.Text}, [Is].EqualTo({"", ""}))
         Assert.That(form.btnAddCharge.Enabled, [Is].False)
+
+        ' A charge date over a year old is refused, and the input stays to be corrected.
+        PickStatute(form, "720-5/19-1(a)")
+        Ui.Answer(Sub(d) CType(d, frmSetNarrative).btnSave.PerformClick(), Ui.Reply(DialogResult.OK))
+        form.btnEditNarrative.PerformClick()
+        form.dtChargeDate.Value = Today.AddDays(-400)
+        form.btnAddCharge.PerformClick()
+        Assert.That(Ui.Seen.Last(), Does.StartWith("Missing Input"))
+        Assert.That(form.dgCharges.Rows.Count, [Is].EqualTo(1))
+        Assert.That(form.txtOffenseDesc.Text, Does.StartWith("without authority knowingly entered"))
+        Assert.That(form.lblCaseType.Text, [Is].EqualTo("CF"))
     End Sub
 
     <Test>
@@ -162,6 +179,7 @@ Public Class ChargeTests
         Dim reviewRows As String() = Nothing
         Ui.Answer(Sub(d)
                       Dim review As frmChargeReview = CType(d, frmChargeReview)
+                      Drag(review, 1, -1) ' a drop on the column header moves nothing
                       Drag(review, 2, 0) ' a traffic charge may not go first
                       Drag(review, 1, 0)
                       reviewRows = GridStatutes(review.dgCharges)
@@ -177,6 +195,21 @@ Public Class ChargeTests
         Assert.That(reviewRows, [Is].EqualTo({"720-5/12-3(a)(1)", "720-5/19-1(a)", "625-5/11-601(b)"}))
         Assert.That(GridStatutes(form.dgCharges), [Is].EqualTo({"720-5/12-3(a)(1)", "720-5/19-1(a)"}))
         Assert.That(gCitationData.ChargeList(0).DescriptionOfOffense, [Is].EqualTo("struck the victim"))
+
+        ' After the middle charge is deleted, the two left are numbered 1 and 2 and a drag swaps them.
+        AddCharge(form, "720-5/16-1(a)(1)")
+        Dim rows As String() = GridStatutes(form.dgCharges)
+        Ui.Answer(Sub(d)
+                      Dim review As frmChargeReview = CType(d, frmChargeReview)
+                      review.dgCharges.ClearSelection()
+                      review.dgCharges.Rows(1).Selected = True
+                      review.btnDelete.PerformClick()
+                      Drag(review, 0, 1)
+                      review.btnSave.PerformClick()
+                  End Sub, Ui.Reply(DialogResult.Yes), Ui.Reply(DialogResult.Yes), Ui.Reply(DialogResult.Yes))
+        Raise(form.dgCharges, "OnCellClick", New DataGridViewCellEventArgs(5, 0))
+        Assert.That(GridStatutes(form.dgCharges), [Is].EqualTo({rows(2), rows(0)}))
+        Assert.That(gCitationData.ChargeList.Select(Function(c) c.ChargeOrderNum), [Is].EqualTo({1, 2}))
     End Sub
 
     <Test>
@@ -193,11 +226,13 @@ Public Class ChargeTests
         Assert.That(GridStatutes(form.dgCharges), [Is].EqualTo({"720-5/19-1(a)", "720-5/12-3(a)(1)"}))
         Assert.That(gCitationData.ChargeList.Count, [Is].EqualTo(2))
 
+        OnHeader(form, "dgCharges_CellClick", New DataGridViewCellEventArgs(6, -1)) ' the header cell deletes nothing
         Ui.Answer(Ui.Reply(DialogResult.Yes))
         Raise(form.dgCharges, "OnCellClick", New DataGridViewCellEventArgs(6, 0))
         Assert.That(Ui.Seen.Last(), Does.StartWith("Are you sure?: Are you sure you want to delete charge #1 (720-5/19-1(a))?"))
         Assert.That(GridStatutes(form.dgCharges), [Is].EqualTo({"720-5/12-3(a)(1)"}))
         Assert.That(gCitationData.ChargeList.Single().StatuteID, [Is].EqualTo("720-5/12-3(a)(1)"))
+        Assert.That({form.dgCharges.Rows(0).Cells(0).Value, gCitationData.ChargeList.Single().ChargeOrderNum}, [Is].EqualTo({1, 1}))
     End Sub
 
     <Test>
@@ -208,6 +243,11 @@ Public Class ChargeTests
                       CType(d, frmCoDefendants).txtCoDefendants.Text = "JANE DOE" & Environment.NewLine & "JIM ROE"
                       CType(d, frmCoDefendants).btnAccept.PerformClick()
                   End Sub)
+        form.rdoCoDefYes.Checked = True
+        Assert.That(form._CoDefendantList, [Is].EqualTo({"JANE DOE", "JIM ROE"}))
+        ' Opened again, the names come back one per line and are accepted as they are.
+        form.rdoCoDefNo.Checked = True
+        Ui.Answer(Sub(d) CType(d, frmCoDefendants).btnAccept.PerformClick())
         form.rdoCoDefYes.Checked = True
         Assert.That(form._CoDefendantList, [Is].EqualTo({"JANE DOE", "JIM ROE"}))
 
@@ -263,6 +303,12 @@ Public Class ChargeTests
         ' Both icons are the same blank placeholder, so only the change of image shows.
         Dim savedIcon As Image = form.btnVehicleInfo.Image
         Assert.That(savedIcon, [Is].Not.SameAs(emptyIcon))
+
+        ' A type that is not in the list, as a complaint saved with one opens, shows none and saves.
+        form._VehicleInfo.VehicleType = "SUV"
+        Ui.Answer(Sub(d) CType(d, frmVehicleInfo).btnSave.PerformClick(), Ui.Reply(DialogResult.Yes))
+        form.btnVehicleInfo.PerformClick()
+        Assert.That(form._VehicleInfo.VehicleType, [Is].Empty)
 
         Ui.Answer(Sub(d) CType(d, frmVehicleInfo).btnCancel.PerformClick(), Ui.Reply(DialogResult.Yes))
         form.btnVehicleInfo.PerformClick()

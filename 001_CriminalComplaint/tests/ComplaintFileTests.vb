@@ -44,6 +44,7 @@ Public Class ComplaintFileTests
         WriteSaved("2026-01-15_DOE_JOHN_ABCD-26-000123.xml", "DOE", "ABCD-26-000123", Now)
         WriteSaved("2026-02-01_ROE_JANE.xml", "ROE", "", Now.AddDays(-2))
         WriteSaved("2025-12-24_POE_EDGAR_WXYZ-25-000001.xml", "POE", "WXYZ-25-000001", Now.AddDays(-1))
+        File.WriteAllText(Path.Combine(XmlFolder, "notes.txt"), "not a complaint")
         Dim listed As New List(Of String)
         Ui.Answer(OpenRow(0, listed))
 
@@ -57,8 +58,16 @@ Public Class ComplaintFileTests
         Assert.That(form.txtReportNumber.Text, [Is].EqualTo("ABCD-26-000123"))
 
         ' The main form's Open Existing button opens the same chooser, with Open Existing chosen.
-        Ui.Answer(OpenRow(1))
+        ' OK with nothing picked is refused, and the main form stays hidden.
+        Dim shownWithoutChoice As Boolean = True
+        Ui.Answer(Sub(d)
+                      CType(d, frmChooseNewOpen).btnOK.PerformClick()
+                      shownWithoutChoice = form.Visible
+                      OpenRow(1)(d)
+                  End Sub, Ui.Reply(DialogResult.OK))
         form.btnOpenExisting.PerformClick()
+        Assert.That(Ui.Seen, Has.Some.StartsWith("Please select..."))
+        Assert.That(shownWithoutChoice, [Is].False)
         Assert.That(form.Visible, [Is].True)
         Assert.That(form.txtDefLast.Text, [Is].EqualTo("POE"))
 
@@ -66,6 +75,12 @@ Public Class ComplaintFileTests
         Ui.Answer(CreateNew)
         form.btnOpenExisting.PerformClick()
         Assert.That(form.txtDefLast.Text & form.txtReportNumber.Text.Trim(" "c, "-"c), [Is].Empty)
+
+        ' Without the data folder the chooser warns once.
+        Directory.Delete(XmlFolder, True)
+        Ui.Answer(Ui.Reply(DialogResult.OK), Sub(d) CType(d, frmChooseNewOpen).btnCancel.PerformClick())
+        form.btnOpenExisting.PerformClick()
+        Assert.That(Ui.Seen.Where(Function(t) t.StartsWith("XML Directory Missing")).Count(), [Is].EqualTo(1))
     End Sub
 
     <Test>
@@ -185,7 +200,7 @@ Public Class ComplaintFileTests
             .txtDefAddress.Text = "12 MAIN ST" : .txtDefCity.Text = "SPRINGFIELD" : .txtDefState.Text = "IL" : .txtDefZip.Text = "62701"
             .txtDefDLN.Text = "D12345678901" : .txtDefDLNState.Text = "IL"
             .cboAgency.SelectedIndex = 5
-            .txtDCNNumber.Text = "DCN-4711" : .txtSAONumber.Text = "SAO-0815" : .txtComplainant.Text = "OFC. SMITH"
+            .txtDCNNumber.Text = "DCN-4711" : .txtSAONumber.Text = "SAO-0815" : .txtComplainant.Text = "OFC. SMITH & <K9> REX"
             .dtChargeDate.Value = Today.AddDays(-3)
             .chkArrestOccurred.Checked = True
             .txtOfficerName.Text = "JANE ROE" : .txtBadgeNumber.Text = "B-42"
@@ -218,6 +233,9 @@ Public Class ComplaintFileTests
         Ui.Answer(Sub(d) CType(d, dlgTaskSelection).btnStay.PerformClick())
         form.btnSave.PerformClick()
         form.Dispose()
+        Dim saved As New Xml.XmlDocument()
+        saved.Load(Directory.GetFiles(XmlFolder).Single())
+        Assert.That(saved.SelectSingleNode("//Complainant").InnerText, [Is].EqualTo("OFC. SMITH & <K9> REX"))
 
         ' Start the program again and open it through the chooser.
         Ui.Answer(OpenRow(0))

@@ -2,7 +2,8 @@
 ' SetDataSource keeps the DataSet; ExportToDisk writes a plain PDF with the report's name (its
 ' class name) as a heading and, for each table, the table name and each row's "Column: value"
 ' lines (DBNull and empty values left out), in Helvetica, wrapped and spread over as many pages
-' as needed. The format argument is not looked at: the output is always PDF.
+' as needed. The format argument is not looked at: the output is always PDF. Close lets go of the
+' DataSet.
 Imports System.IO
 Imports System.Text
 
@@ -19,6 +20,10 @@ Namespace CrystalReports.Engine
 
         Public Sub SetDataSource(ByVal dataSet As DataSet)
             _data = dataSet
+        End Sub
+
+        Public Sub Close()
+            _data = Nothing
         End Sub
 
         Public Sub ExportToDisk(ByVal formatType As CrystalDecisions.Shared.ExportFormatType, ByVal fileName As String)
