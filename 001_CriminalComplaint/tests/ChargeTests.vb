@@ -166,6 +166,7 @@ Public Class ChargeTests
         Assert.That(parts("720-5/12-3"), [Is].EqualTo({"720", "5", "12-3"}))
         Assert.That(parts("625-5/3-707"), [Is].EqualTo({"625", "5", "3-707"}))
         Assert.That(parts("15-4-2"), [Is].EqualTo({"15", "4", "2"}))
+        Assert.That(parts("720-5"), [Is].EqualTo({"720", "5", ""})) ' no section after the act
         Assert.That(parts("[CUSTOM]"), [Is].EqualTo({Nothing, "", Nothing}))
     End Sub
 
