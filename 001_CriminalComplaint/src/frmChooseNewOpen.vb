@@ -52,12 +52,12 @@ Public Class frmChooseNewOpen
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
         ' The main form shows again only for a choice this dialog accepts.
-        If rdoCreateNew.Checked OrElse lstPreviousComplaints.SelectedIndex >= 0 Then mdlMain.gComplaintForm.Show()
-
         If rdoCreateNew.Checked = True Then
+            mdlMain.gComplaintForm.Show()
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         ElseIf lstPreviousComplaints.SelectedIndex >= 0 AndAlso rdoOpenExisting.Checked = True Then
+            mdlMain.gComplaintForm.Show()
 
             ' The list box rows were added from ComplaintList in the same order, so the selected
             ' index maps straight to a complaint.
