@@ -40,14 +40,14 @@ Public Class CustomSteps
         ' the next line.
         ' Starting from the box's text keeps a typed folder when the dialog is cancelled.
         chosenPath = txtTarget.Text
-        Dim t As New Thread(New System.Threading.ThreadStart(AddressOf Me.DoWork))
+        Dim t As New Thread(New System.Threading.ThreadStart(AddressOf Me.ShowFolderChooser))
         t.SetApartmentState(System.Threading.ApartmentState.STA)
         t.Start()
         t.Join()
         txtTarget.Text = chosenPath
     End Sub
 
-    Private Sub DoWork()
+    Private Sub ShowFolderChooser()
 
         chooser = New FolderBrowserDialog
         chooser.Description = "Choose folder to save CriminalComplaint report data files..."

@@ -16,8 +16,8 @@ Public Class frmCoDefendants
 
     Private Sub frmCoDefendants_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If CoDefendants Is Nothing = False AndAlso CoDefendants.Count > 0 Then
-            For Each Ctr As String In CoDefendants
-                txtCoDefendants.Text &= Ctr.Trim & vbNewLine
+            For Each CoDefendant As String In CoDefendants
+                txtCoDefendants.Text &= CoDefendant.Trim & vbNewLine
             Next
 
         End If

@@ -109,10 +109,10 @@ Partial Public Class frmComplaint
         ResetForm()
 
         ' The second argument lets the reader detect the encoding from a byte order mark.
-        Dim ExistingComplaint As New StreamReader(ChosenComplaint.FilePath, True)
+        Dim ComplaintReader As New StreamReader(ChosenComplaint.FilePath, True)
 
-        If ExistingComplaint IsNot Nothing Then
-            Dim str As String = Net.WebUtility.HtmlDecode(ExistingComplaint.ReadLine())
+        If ComplaintReader IsNot Nothing Then
+            Dim str As String = Net.WebUtility.HtmlDecode(ComplaintReader.ReadLine())
             Dim cf As ChargeFields
             ' The line read before the loop is the one handled in the body, and the next line is
             ' read only at the bottom, after the Try block, so the loop ends when that read finds
@@ -384,7 +384,7 @@ Partial Public Class frmComplaint
                         Exit Try
                     End If
                     If str.Contains("<ChargeList>") Then
-                        str = Net.WebUtility.HtmlDecode(ExistingComplaint.ReadLine())
+                        str = Net.WebUtility.HtmlDecode(ComplaintReader.ReadLine())
                         ' At the end of the file ReadLine returns Nothing, so Contains throws. The
                         ' catch then ends the charge list, and any charges not yet closed by
                         ' </Charge> are dropped.
@@ -409,7 +409,7 @@ Partial Public Class frmComplaint
                                 If Not str.Contains("</DescriptionOfOffense>") Then
                                     Dim counter As Integer = 0
                                     Do
-                                        str = Net.WebUtility.HtmlDecode(ExistingComplaint.ReadLine())
+                                        str = Net.WebUtility.HtmlDecode(ComplaintReader.ReadLine())
                                         cf.DescriptionOfOffense &= vbCrLf & str.Replace("<DescriptionOfOffense>", "").Replace("</DescriptionOfOffense>", "").Trim()
                                         counter += 1
                                     Loop While Not str.Contains("</DescriptionOfOffense>") AndAlso counter <= 10
@@ -419,7 +419,7 @@ Partial Public Class frmComplaint
                             ElseIf str.Contains("<CaseType>") Then
                                 cf.CaseType = str.Replace("<CaseType>", "").Replace("</CaseType>", "").Trim()
                             End If
-                            str = Net.WebUtility.HtmlDecode(ExistingComplaint.ReadLine())
+                            str = Net.WebUtility.HtmlDecode(ComplaintReader.ReadLine())
                         Loop
                         'Sort the list.
                         If gCitationData.ChargeList IsNot Nothing AndAlso gCitationData.ChargeList.Count > 0 Then
@@ -434,11 +434,11 @@ Partial Public Class frmComplaint
                 Catch ex As Exception
                     'something went wrong here.
                 End Try
-                str = Net.WebUtility.HtmlDecode(ExistingComplaint.ReadLine())
+                str = Net.WebUtility.HtmlDecode(ComplaintReader.ReadLine())
             Loop
         End If
-        ExistingComplaint.Close()
-        ExistingComplaint = Nothing
+        ComplaintReader.Close()
+        ComplaintReader = Nothing
         _loadingPreviousComplaint = False
     End Sub
 

@@ -11,9 +11,9 @@ Partial Public Class frmComplaint
                 btnSave.MouseHover, btnVehicleInfo.MouseHover, cboAgency.MouseHover, dtChargeDate.MouseHover, txtReportNumber.MouseHover
 
         ' Every control in the Handles list is a Control, so this cast holds for all of them.
-        Dim frmTool As String = CType(sender, Control).Name
+        Dim ControlName As String = CType(sender, Control).Name
 
-        Select Case frmTool
+        Select Case ControlName
 
             ' ToolTipTitle belongs to the whole ToolTip, not to one control, so each case sets it
             ' again before SetToolTip.

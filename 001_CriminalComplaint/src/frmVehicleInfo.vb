@@ -59,41 +59,41 @@ Public Class frmVehicleInfo
         'Build confirming string, displaying information to user
 
         ' ----- Grab license plate state for MsgBox display
-        Dim sngLicPlate_State As String = vbNullString
+        Dim strLicPlate_State As String = vbNullString
         ' A state typed in that isn't in the list leaves SelectedItem empty, so the typed text is
         ' shown instead.
         If cboPlateState.SelectedItem Is Nothing Then
-            sngLicPlate_State = cboPlateState.Text.Trim
+            strLicPlate_State = cboPlateState.Text.Trim
 
         Else
-            sngLicPlate_State = cboPlateState.SelectedItem.ToString
+            strLicPlate_State = cboPlateState.SelectedItem.ToString
 
         End If
         ' ----- 
 
         'Confirm information on screen before saving
-        Dim sng_ConfirmText As String = "Please confirm that the below Vehicle information is complete and correct: " & vbNewLine & vbNewLine
+        Dim strConfirmText As String = "Please confirm that the below Vehicle information is complete and correct: " & vbNewLine & vbNewLine
 
         'Licence info
-        sng_ConfirmText = sng_ConfirmText & "Plate: " & sngLicPlate_State & " " & txtLicensePlate.Text & vbNewLine
+        strConfirmText = strConfirmText & "Plate: " & strLicPlate_State & " " & txtLicensePlate.Text & vbNewLine
         ' Reg year, vehicle type and vehicle year show empty when a reopened complaint's value is
         ' not in their list; the complaint's check then asks for them.
-        sng_ConfirmText = sng_ConfirmText & "Reg Year: " & cboRegYear.Text & vbNewLine
-        sng_ConfirmText = sng_ConfirmText & cboVehicleType.Text & vbNewLine
-        sng_ConfirmText = sng_ConfirmText & cboVehYear.Text
+        strConfirmText = strConfirmText & "Reg Year: " & cboRegYear.Text & vbNewLine
+        strConfirmText = strConfirmText & cboVehicleType.Text & vbNewLine
+        strConfirmText = strConfirmText & cboVehYear.Text
 
         'Line below only needed if a Make has been selected
         If cboMake.SelectedItem Is Nothing = False Then
-            sng_ConfirmText = sng_ConfirmText & " " & cboMake.SelectedItem.ToString
+            strConfirmText = strConfirmText & " " & cboMake.SelectedItem.ToString
 
         End If
 
 
         'Vehicle identifiers
-        sng_ConfirmText = sng_ConfirmText & vbNewLine & "VIN: " & txtVIN.Text
+        strConfirmText = strConfirmText & vbNewLine & "VIN: " & txtVIN.Text
 
         'Allow user to edit information, if needed
-        Dim ans As MsgBoxResult = MessageBox.Show(sng_ConfirmText, "Confirm Vehicle Info", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        Dim ans As MsgBoxResult = MessageBox.Show(strConfirmText, "Confirm Vehicle Info", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
         ' MessageBox.Show returns a DialogResult, compared here by value with MsgBoxResult. Yes is
         ' 6 in both.

@@ -340,14 +340,14 @@ Public Module mdlMain
 
             'fill simple one record table
             cData.LongFormComplaint.Rows.Add()
-            Dim dBdr As dsComplaintData.LongFormComplaintRow
-            dBdr = cData.LongFormComplaint.Rows(0)
-            dBdr.AOBadge = reportData.AOBadge
-            dBdr.AOName = reportData.AOName
-            dBdr.ArrestTime = reportData.ArrestTime
-            dBdr.Bond = reportData.Bond
-            dBdr.ChargeDate = reportData.ChargeDate
-            dBdr.CoDefendants = reportData.CoDefendants
+            Dim complaintRow As dsComplaintData.LongFormComplaintRow
+            complaintRow = cData.LongFormComplaint.Rows(0)
+            complaintRow.AOBadge = reportData.AOBadge
+            complaintRow.AOName = reportData.AOName
+            complaintRow.ArrestTime = reportData.ArrestTime
+            complaintRow.Bond = reportData.Bond
+            complaintRow.ChargeDate = reportData.ChargeDate
+            complaintRow.CoDefendants = reportData.CoDefendants
             If reportData.CoDefendants AndAlso Not reportData.CoDefendantList Is Nothing AndAlso reportData.CoDefendantList.Count > 0 Then
                 Dim coDefText = ""
                 For Each coDef In reportData.CoDefendantList
@@ -356,57 +356,57 @@ Public Module mdlMain
                 ' Drops the trailing "; ", so ["A","B"] becomes "A; B". The joined list is stored
                 ' in the CaseNumber column.
                 coDefText = coDefText.Substring(0, coDefText.Length - 2)
-                dBdr.CaseNumber = coDefText
+                complaintRow.CaseNumber = coDefText
             End If
-            dBdr.Complainant = reportData.Complainant
-            dBdr.ComplaintID = reportData.ComplaintID
-            dBdr.DateOfArrest = reportData.DateOfArrest
-            dBdr.DCNNumber = reportData.DCNNumber
-            dBdr.DefAddress = reportData.DefAddress
-            dBdr.DefCity = reportData.DefCity
-            dBdr.DefDLN = reportData.DefDLN
-            dBdr.DefDLNState = reportData.DefDLNState
-            dBdr.DefDOB = reportData.DefDOB
-            dBdr.DefFirstName = reportData.DefFirstName
-            dBdr.DefGender = reportData.DefGender
-            dBdr.DefLastName = reportData.DefLastName
-            dBdr.DefMiddleName = reportData.DefMiddleName
-            dBdr.DefPhone = reportData.DefPhone
-            dBdr.DefRace = reportData.DefRace
-            dBdr.DefSSN = reportData.DefSSN
-            dBdr.DefState = reportData.DefState
-            dBdr.DefSuffix = reportData.DefSuffix
-            dBdr.DefZip = reportData.DefZip
-            dBdr.Municipality = reportData.Municipality
-            dBdr.NextDate = reportData.NextDate
-            dBdr.NextTime = reportData.NextTime
-            dBdr.ReportNumber = reportData.ReportNumber
-            dBdr.SAONumber = reportData.SAONumber
-            dBdr.StatuteClass = reportData.StatuteClass
-            dBdr.SwornDate = reportData.SwornDate
+            complaintRow.Complainant = reportData.Complainant
+            complaintRow.ComplaintID = reportData.ComplaintID
+            complaintRow.DateOfArrest = reportData.DateOfArrest
+            complaintRow.DCNNumber = reportData.DCNNumber
+            complaintRow.DefAddress = reportData.DefAddress
+            complaintRow.DefCity = reportData.DefCity
+            complaintRow.DefDLN = reportData.DefDLN
+            complaintRow.DefDLNState = reportData.DefDLNState
+            complaintRow.DefDOB = reportData.DefDOB
+            complaintRow.DefFirstName = reportData.DefFirstName
+            complaintRow.DefGender = reportData.DefGender
+            complaintRow.DefLastName = reportData.DefLastName
+            complaintRow.DefMiddleName = reportData.DefMiddleName
+            complaintRow.DefPhone = reportData.DefPhone
+            complaintRow.DefRace = reportData.DefRace
+            complaintRow.DefSSN = reportData.DefSSN
+            complaintRow.DefState = reportData.DefState
+            complaintRow.DefSuffix = reportData.DefSuffix
+            complaintRow.DefZip = reportData.DefZip
+            complaintRow.Municipality = reportData.Municipality
+            complaintRow.NextDate = reportData.NextDate
+            complaintRow.NextTime = reportData.NextTime
+            complaintRow.ReportNumber = reportData.ReportNumber
+            complaintRow.SAONumber = reportData.SAONumber
+            complaintRow.StatuteClass = reportData.StatuteClass
+            complaintRow.SwornDate = reportData.SwornDate
             If reportData.WarrantlessArrest Then
-                dBdr.WarrantlessArrest = "Yes"
+                complaintRow.WarrantlessArrest = "Yes"
             Else
-                dBdr.WarrantlessArrest = "No"
+                complaintRow.WarrantlessArrest = "No"
             End If
-            dBdr.WarrantlessDate = reportData.WarrantlessDate
-            dBdr.NumberOfCharges = reportData.ChargeList.Count
+            complaintRow.WarrantlessDate = reportData.WarrantlessDate
+            complaintRow.NumberOfCharges = reportData.ChargeList.Count
             If Not reportData.VehicleInfo Is Nothing Then
-                dBdr.VehLicensePlateNum = reportData.VehicleInfo.LicensePlateNumber.ToUpper
-                dBdr.VehLicensePlateState = reportData.VehicleInfo.LicensePlateState.ToUpper
-                dBdr.VehMake = reportData.VehicleInfo.Make.ToUpper
+                complaintRow.VehLicensePlateNum = reportData.VehicleInfo.LicensePlateNumber.ToUpper
+                complaintRow.VehLicensePlateState = reportData.VehicleInfo.LicensePlateState.ToUpper
+                complaintRow.VehMake = reportData.VehicleInfo.Make.ToUpper
                 ' "0000" pads a year to four digits, e.g. 98 becomes "0098".
-                dBdr.VehRegYear = reportData.VehicleInfo.RegistrationYear.ToString("0000")
-                dBdr.VehType = reportData.VehicleInfo.VehicleType.ToUpper
-                dBdr.VehVIN = reportData.VehicleInfo.VIN.ToUpper
-                dBdr.VehYear = reportData.VehicleInfo.VehicleYear.ToString("0000")
+                complaintRow.VehRegYear = reportData.VehicleInfo.RegistrationYear.ToString("0000")
+                complaintRow.VehType = reportData.VehicleInfo.VehicleType.ToUpper
+                complaintRow.VehVIN = reportData.VehicleInfo.VIN.ToUpper
+                complaintRow.VehYear = reportData.VehicleInfo.VehicleYear.ToString("0000")
             End If
 
             ' When no charge has case type CF or CM, each charge gets its own complaint PDF. The
             ' Charge table is cleared on every pass so the report sees one row. NumberOfCharges
             ' stays at 1 until the loop ends and is then set back to the full count.
             If OnlyTRcharges Then
-                dBdr.NumberOfCharges = 1
+                complaintRow.NumberOfCharges = 1
                 Dim i As Integer = 1
                 For Each charge In reportData.ChargeList
                     cData.Charge.Rows.Clear()
@@ -426,7 +426,7 @@ Public Module mdlMain
                     generateReportHelper(cData, reportPDF, ExportMethod)
                     i += 1
                 Next
-                dBdr.NumberOfCharges = reportData.ChargeList.Count
+                complaintRow.NumberOfCharges = reportData.ChargeList.Count
             End If
 
             ' The table is refilled with every charge, so the combined complaint, the warrant and
@@ -455,16 +455,16 @@ Public Module mdlMain
                 ' This choice reads the "Yes"/"No" text set from WarrantlessArrest above.
                 ' ProcessComplaint has already switched the file name to the notice name for a
                 ' warrantless arrest.
-                If dBdr.WarrantlessArrest = "No" Then
+                If complaintRow.WarrantlessArrest = "No" Then
                     Dim repDocWarr As New WarrantOfArrest
                     repDocWarr.SetDataSource(cData)
                     repDocWarr.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, ExtraReportPDFFileName)
                     repDocWarr.Close()
                 Else
-                    Dim repDocNoTicket As New NoticeOfArrestWithoutWarrant
-                    repDocNoTicket.SetDataSource(cData)
-                    repDocNoTicket.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, ExtraReportPDFFileName)
-                    repDocNoTicket.Close()
+                    Dim repDocNotice As New NoticeOfArrestWithoutWarrant
+                    repDocNotice.SetDataSource(cData)
+                    repDocNotice.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, ExtraReportPDFFileName)
+                    repDocNotice.Close()
                 End If
 
                 If ExportMethod = OutputOption.PDF Then
