@@ -496,9 +496,7 @@ Public Class ChargeFields : Implements IComparable
             ' Chapter is the text before the first hyphen. For "720-5/12-3" this gives "720".
             ' Without a hyphen, or when the ID is Nothing or empty, this returns Nothing.
             If (_StatuteId IsNot Nothing) AndAlso (_StatuteId.Length > 0) AndAlso (_StatuteId.Contains("-")) Then
-                Dim nCharLocat As Integer = _StatuteId.IndexOf("-")
-                Dim sChpt As String = _StatuteId.Substring(0, nCharLocat)
-                Return sChpt
+                Return _StatuteId.Substring(0, _StatuteId.IndexOf("-"))
             Else
                 Return Nothing
             End If
@@ -513,8 +511,8 @@ Public Class ChargeFields : Implements IComparable
             If (_StatuteId IsNot Nothing) AndAlso (_StatuteId.Length > 0) AndAlso (_StatuteId.Contains("-")) Then
                 ' Takes the second hyphen-separated piece, then cuts it at the first "/". For
                 ' "720-5/12-3" the split on "-" gives "5/12", and the cut gives "5".
-                sRetval = _StatuteId.Split(New [Char]() {"-"c})(1)    'This gets only the Act portion of the Statute Id
-                If sRetval.Contains("/") Then sRetval = sRetval.Split(New [Char]() {"/"c})(0)    'This gets only the Act portion of the Statute Id
+                sRetval = _StatuteId.Split("-"c)(1)    'This gets only the Act portion of the Statute Id
+                If sRetval.Contains("/") Then sRetval = sRetval.Split("/"c)(0)    'This gets only the Act portion of the Statute Id
             End If
             Return sRetval
         End Get
@@ -736,14 +734,13 @@ Public Class ExistingComplaint : Implements IComparable
     ''' so edits made on the same day fall back to the report number, also in reverse text order.
     ''' </summary>
     Public Function CompareTo(ByVal obj As Object) As Integer Implements System.IComparable.CompareTo
-        Dim ec1 As ExistingComplaint = Me
         Dim ec2 As ExistingComplaint = CType(obj, ExistingComplaint)
         ' When both SortValues match, the shared prefix cancels out. The tie is then settled by
         ' DefName in ascending order, so the result is stable for equal keys.
-        If ec1.SortValue = ec2.SortValue Then
-            Return String.Compare(ec1.SortValue & ec1.DefName, ec2.SortValue & ec2.DefName)
+        If SortValue = ec2.SortValue Then
+            Return String.Compare(SortValue & DefName, ec2.SortValue & ec2.DefName)
         Else
-            Return String.Compare(ec2.SortValue, ec1.SortValue)
+            Return String.Compare(ec2.SortValue, SortValue)
         End If
     End Function
 #End Region

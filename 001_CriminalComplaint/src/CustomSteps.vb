@@ -40,7 +40,7 @@ Public Class CustomSteps
         ' the next line.
         ' Starting from the box's text keeps a typed folder when the dialog is cancelled.
         chosenPath = txtTarget.Text
-        Dim t As New Thread(New System.Threading.ThreadStart(AddressOf Me.ShowFolderChooser))
+        Dim t As New Thread(AddressOf ShowFolderChooser)
         t.SetApartmentState(System.Threading.ApartmentState.STA)
         t.Start()
         t.Join()

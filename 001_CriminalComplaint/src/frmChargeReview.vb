@@ -204,22 +204,18 @@ Public Class frmChargeReview
 
         If dgCharges.SelectedRows.Count > 0 Then
 
-            Dim oCharge As ChargeFields = Nothing
-
-            Dim SelectedRowIndex As Integer = dgCharges.SelectedRows(0).Index
             ' The charge is found by the order number in column 0, not by row index.
-            Dim ChgOrderNumber As Integer = CInt(dgCharges.Rows(SelectedRowIndex).Cells(0).Value)
+            Dim ChgOrderNumber As Integer = CInt(dgCharges.SelectedRows(0).Cells(colChgNum.Index).Value)
             For Each chg In _LocalChargeList
                 If chg.ChargeOrderNum = ChgOrderNumber Then
-                    oCharge = chg
                     _SelectedCharge = chg
                     ''update details on form...
-                    txtChargeNum.Text = CStr(oCharge.ChargeOrderNum)
-                    txtStatuteID.Text = oCharge.StatuteID
-                    txtStatuteDesc.Text = oCharge.StatuteDesc
-                    txtChargeClass.Text = oCharge.ChargeClass
-                    txtCaseType.Text = oCharge.CaseType
-                    txtOffenseDesc.Text = oCharge.DescriptionOfOffense
+                    txtChargeNum.Text = CStr(chg.ChargeOrderNum)
+                    txtStatuteID.Text = chg.StatuteID
+                    txtStatuteDesc.Text = chg.StatuteDesc
+                    txtChargeClass.Text = chg.ChargeClass
+                    txtCaseType.Text = chg.CaseType
+                    txtOffenseDesc.Text = chg.DescriptionOfOffense
                     Exit For
                 End If
             Next
@@ -233,7 +229,7 @@ Public Class frmChargeReview
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
 
         If Not _SelectedCharge Is Nothing Then
-            If MessageBox.Show("Are you sure you want to delete charge #" & dgCharges.Rows(dgCharges.SelectedRows(0).Index).Cells(0).Value & "?" & vbNewLine & vbNewLine & _SelectedCharge.StatuteID & " - " & _SelectedCharge.StatuteDesc & vbNewLine, "Delete Charge?", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            If MessageBox.Show("Are you sure you want to delete charge #" & dgCharges.SelectedRows(0).Cells(colChgNum.Index).Value & "?" & vbNewLine & vbNewLine & _SelectedCharge.StatuteID & " - " & _SelectedCharge.StatuteDesc & vbNewLine, "Delete Charge?", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 ' The list and the grid lose the same entry, which keeps row index and list index
                 ' in step.
                 _LocalChargeList.Remove(_SelectedCharge)
@@ -241,7 +237,7 @@ Public Class frmChargeReview
                 ' The charges left are numbered 1 to n again, as the drag code expects.
                 For i As Integer = 0 To _LocalChargeList.Count - 1
                     _LocalChargeList(i).ChargeOrderNum = i + 1
-                    dgCharges.Rows(i).Cells(0).Value = i + 1
+                    dgCharges.Rows(i).Cells(colChgNum.Index).Value = i + 1
                 Next
                 ' With nothing selected, the detail fields are blanked and Remove stays disabled
                 ' until a new row is picked.

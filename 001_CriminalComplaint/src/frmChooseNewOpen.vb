@@ -105,7 +105,7 @@ Public Class frmChooseNewOpen
                     ' The file name gets a leading backslash, which the Replace calls strip. For
                     ' "...\<date>_A_B_C.xml" the parts are "\<date>", "A", "B", "C.xml".
                     Dim FileNameOnly As String = "\" & IO.Path.GetFileName(File)
-                    Dim Parts() As String = FileNameOnly.Split(New Char() {CChar("_")})
+                    Dim Parts() As String = FileNameOnly.Split("_"c)
                     Dim NewComplaint As ExistingComplaint
                     ' With three parts the last one loses ".xml" and the fourth value is empty.
                     ' A file with fewer than three parts, or a first part that is not a date, is

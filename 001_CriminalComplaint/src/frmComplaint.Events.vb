@@ -753,7 +753,7 @@ Partial Public Class frmComplaint
         'Handle clicks on user-clickable columns (buttons, links, etc)
 
         'Edit column has an ellipsis...
-        If e.ColumnIndex = (5) Then
+        If e.ColumnIndex = colEdit.Index Then
             'User wishes to edit a charge.
             'Open the Charge Review screen for complaint and pass it the charges list
             'and the selected charge
@@ -773,12 +773,6 @@ Partial Public Class frmComplaint
                     Dim CurrentCharge As ChargeFields
                     For Each CurrentCharge In gCitationData.ChargeList
                         With CurrentCharge
-                            .ChargeOrderNum = CurrentCharge.ChargeOrderNum
-                            .DescriptionOfOffense = CurrentCharge.DescriptionOfOffense
-                            .StatuteID = CurrentCharge.StatuteID
-                            .StatuteDesc = CurrentCharge.StatuteDesc
-                            .ChargeClass = CurrentCharge.ChargeClass
-                            .CaseType = CurrentCharge.CaseType
                             'Add a brand new row to the charge dgv
                             dgCharges.Rows.Add(
                                 .ChargeOrderNum,
@@ -796,11 +790,11 @@ Partial Public Class frmComplaint
                 End If
             End If
 
-        ElseIf e.ColumnIndex = (6) AndAlso e.RowIndex >= 0 Then
+        ElseIf e.ColumnIndex = colDelete.Index AndAlso e.RowIndex >= 0 Then
             'User has clicked delete (the header cell, row -1, deletes nothing)
             'Confirm deletion?
             If MessageBox.Show("Are you sure you want to delete charge #" & e.RowIndex + 1 & _
-                               " (" & dgCharges.Rows(e.RowIndex).Cells(1).Value & ")?",
+                               " (" & dgCharges.Rows(e.RowIndex).Cells(colStatute.Index).Value & ")?",
                                "Are you sure?",
                                MessageBoxButtons.YesNo,
                                MessageBoxIcon.Question) = DialogResult.Yes Then
@@ -813,7 +807,7 @@ Partial Public Class frmComplaint
                 For Each ChargeToDelete In gCitationData.ChargeList
                     'We can probably assume, for now, that the statute number is unique
                     'when viewing one complaint.
-                    If ChargeToDelete.StatuteID = dgCharges.Rows(e.RowIndex).Cells(1).Value.ToString Then
+                    If ChargeToDelete.StatuteID = dgCharges.Rows(e.RowIndex).Cells(colStatute.Index).Value.ToString Then
                         gCitationData.ChargeList.Remove(ChargeToDelete)
                         'Delete the row on the chargeDGV
                         dgCharges.Rows.Remove(dgCharges.Rows(e.RowIndex))
@@ -821,7 +815,7 @@ Partial Public Class frmComplaint
                         ' handed to the review screen.
                         For i As Integer = 0 To gCitationData.ChargeList.Count - 1
                             gCitationData.ChargeList(i).ChargeOrderNum = i + 1
-                            dgCharges.Rows(i).Cells(0).Value = i + 1
+                            dgCharges.Rows(i).Cells(colChargeNum.Index).Value = i + 1
                         Next
                         dgCharges.Refresh()
                         Exit For

@@ -43,8 +43,8 @@ Partial Public Class frmComplaint
             .QueryDisplayPopUpButton = True
             .Top = 47
             .Left = 12
-            .QueryComboBoxColor = Color.FromArgb(CType(255, Byte), CType(255, Byte), CType(255, Byte), CType(128, Byte))
-            .QueryControlBackColor = Color.FromArgb(CType(255, Byte), CType(240, Byte), CType(240, Byte), CType(240, Byte))
+            .QueryComboBoxColor = Color.FromArgb(255, 255, 255, 128)
+            .QueryControlBackColor = Color.FromArgb(255, 240, 240, 240)
             .QueryControlWidth = 375
             .TabStop = True
             .TabIndex = 20

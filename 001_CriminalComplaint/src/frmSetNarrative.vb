@@ -38,14 +38,14 @@ Public Class frmSetNarrative
         txtAsterisks.Text = ""
         If Not _ActiveStatute Is Nothing AndAlso Not _ActiveStatute.Asterisks Is Nothing AndAlso _ActiveStatute.Asterisks.Length > 0 Then
             For Each Asterisk As StatutesStatuteAsterisksAsterisk In _ActiveStatute.Asterisks
-                txtAsterisks.Text &= Asterisk.Value & Chr(13) & Chr(10)
+                txtAsterisks.Text &= Asterisk.Value & vbCrLf
             Next
         End If
 
         txtNotes.Text = ""
         If Not _ActiveStatute Is Nothing AndAlso Not _ActiveStatute.Notes Is Nothing AndAlso _ActiveStatute.Notes.Length > 0 Then
             For Each Note As StatutesStatuteNotes In _ActiveStatute.Notes
-                txtNotes.Text &= Note.Note & Chr(13) & Chr(10)
+                txtNotes.Text &= Note.Note & vbCrLf
             Next
         End If
 

@@ -93,11 +93,9 @@ Public Class frmVehicleInfo
         strConfirmText = strConfirmText & vbNewLine & "VIN: " & txtVIN.Text
 
         'Allow user to edit information, if needed
-        Dim ans As MsgBoxResult = MessageBox.Show(strConfirmText, "Confirm Vehicle Info", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        Dim ans As DialogResult = MessageBox.Show(strConfirmText, "Confirm Vehicle Info", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
-        ' MessageBox.Show returns a DialogResult, compared here by value with MsgBoxResult. Yes is
-        ' 6 in both.
-        If ans = MsgBoxResult.Yes Then
+        If ans = DialogResult.Yes Then
             'Save info 
             Me.DialogResult = DialogResult.Yes
             Me.Close()
@@ -118,7 +116,7 @@ Public Class frmVehicleInfo
             Me.Close()
 
         Else
-            Dim ans As MsgBoxResult = MessageBox.Show("Do you want to remove all Vehicle information from this Complaint?" & vbNewLine & vbNewLine & _
+            Dim ans As DialogResult = MessageBox.Show("Do you want to remove all Vehicle information from this Complaint?" & vbNewLine & vbNewLine & _
                                         "Yes = Remove Vehicle Info from Complaint" & vbNewLine & _
                                         "No = Exit Vehicle screen, and leave vehicle info intact" & vbNewLine & _
                                         "Cancel = Return to Vehicle entry screen and do nothing else", _
@@ -128,18 +126,18 @@ Public Class frmVehicleInfo
 
             ' The button's Cancel result is already set when this runs, so each branch overwrites
             ' it. None keeps the modal dialog open for more editing.
-            If ans = MsgBoxResult.Yes Then
+            If ans = DialogResult.Yes Then
                 'Delete all current Vehicle info
                 _VehicleInfo = Nothing
                 Me.DialogResult = Windows.Forms.DialogResult.Abort
                 Me.Close()
 
-            ElseIf ans = MsgBoxResult.No Then
+            ElseIf ans = DialogResult.No Then
                 'Cancel new data, return for original Complaint data (if any)
                 Me.DialogResult = Windows.Forms.DialogResult.No
                 Me.Close()
 
-            ElseIf ans = MsgBoxResult.Cancel Then
+            ElseIf ans = DialogResult.Cancel Then
                 'Return to Vehicle Info screen data entry
                 Me.DialogResult = Windows.Forms.DialogResult.None
 

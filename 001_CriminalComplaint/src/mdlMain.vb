@@ -477,8 +477,7 @@ Public Module mdlMain
                     info.WindowStyle = ProcessWindowStyle.Hidden
                     info.FileName = ExtraReportPDFFileName
 
-                    Dim p As System.Diagnostics.Process = Nothing
-                    p = StartShell(info)
+                    Dim p As Process = StartShell(info)
 
                     If ExportMethod = OutputOption.Print Then
                         ' With Print alone no PDF is left behind. The 3-second wait gives the
@@ -521,8 +520,7 @@ Public Module mdlMain
             info.WindowStyle = ProcessWindowStyle.Hidden
             info.FileName = PDFFileName
 
-            Dim p As System.Diagnostics.Process = Nothing
-            p = StartShell(info)
+            Dim p As Process = StartShell(info)
 
             If ExportMethod = OutputOption.Print Then
                 ' With Print alone the file is removed after the 3-second wait that lets the shell
